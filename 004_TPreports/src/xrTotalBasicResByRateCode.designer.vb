@@ -1,0 +1,1045 @@
+Option Strict Off
+Option Explicit On
+
+Partial Class xrTotalBasicResByRateCode
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'Required by the Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Designer
+    'It can be modified using the Designer.  Do not modify it
+    'using the code editor.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso Not components Is Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Designer
+    'It can be modified using the Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(xrTotalBasicResByRateCode))
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand
+        Me.XrTable5 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow13 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell25 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell26 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell27 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell28 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell29 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell30 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrLine3 = New DevExpress.XtraReports.UI.XRLine
+        Me.XrTable4 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow8 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell2 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand
+        Me.XrLine4 = New DevExpress.XtraReports.UI.XRLine
+        Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel
+        Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo
+        Me.CurrentEstDataSet1 = New torriVio.CurrentEstDataSet
+        Me.DetailReport = New DevExpress.XtraReports.UI.DetailReportBand
+        Me.ItemDetail = New DevExpress.XtraReports.UI.DetailBand
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.xrcRate = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrcAmount = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrLabel5 = New DevExpress.XtraReports.UI.XRLabel
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel
+        Me.XrTable3 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow3 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell8 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow7 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell16 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow6 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell13 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell14 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow5 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell11 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell12 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow4 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell9 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell10 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand
+        Me.XrLine1 = New DevExpress.XtraReports.UI.XRLine
+        Me.XrTable6 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow14 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell35 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell36 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell37 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell38 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell39 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrLine2 = New DevExpress.XtraReports.UI.XRLine
+        Me.GroupHeader1 = New DevExpress.XtraReports.UI.GroupHeaderBand
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.xrcComp = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrcDescription = New DevExpress.XtraReports.UI.XRTableCell
+        Me.fUnit = New DevExpress.XtraReports.UI.CalculatedField
+        Me.FormattingRule1 = New DevExpress.XtraReports.UI.FormattingRule
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel
+        Me.ReportFooter = New DevExpress.XtraReports.UI.ReportFooterBand
+        Me.XrTableStamps2 = New DevExpress.XtraReports.UI.XRTable
+        Me.XrTableRow9 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell18 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow10 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell19 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell20 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow11 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell21 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell22 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableRow12 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell23 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell24 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableStamps1 = New DevExpress.XtraReports.UI.XRTable
+        Me.xrrTop1 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell4 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrrTop2 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.xrcTopLeft = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrcTopRight = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrrBottom1 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.XrTableCell6 = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrrBottom2 = New DevExpress.XtraReports.UI.XRTableRow
+        Me.xrcBottomLeft = New DevExpress.XtraReports.UI.XRTableCell
+        Me.xrcBottomRight = New DevExpress.XtraReports.UI.XRTableCell
+        Me.fTotalBasicResCode = New DevExpress.XtraReports.UI.CalculatedField
+        CType(Me.XrTable5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CurrentEstDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTableStamps2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTableStamps1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Height = 0
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.Detail.SortFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("cSortBy", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable5, Me.XrLine3, Me.XrTable4})
+        Me.PageHeader.Height = 46
+        Me.PageHeader.Name = "PageHeader"
+        Me.PageHeader.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.PageHeader.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrTable5
+        '
+        Me.XrTable5.BackColor = System.Drawing.Color.LightGray
+        Me.XrTable5.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable5.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Italic)
+        Me.XrTable5.Location = New System.Drawing.Point(0, 27)
+        Me.XrTable5.Name = "XrTable5"
+        Me.XrTable5.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow13})
+        Me.XrTable5.Size = New System.Drawing.Size(667, 17)
+        Me.XrTable5.StylePriority.UseBackColor = False
+        Me.XrTable5.StylePriority.UseBorders = False
+        Me.XrTable5.StylePriority.UseFont = False
+        Me.XrTable5.StylePriority.UseTextAlignment = False
+        Me.XrTable5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrTableRow13
+        '
+        Me.XrTableRow13.Borders = CType(DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Bottom, DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableRow13.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell25, Me.XrTableCell26, Me.XrTableCell27, Me.XrTableCell28, Me.XrTableCell29, Me.XrTableCell30})
+        Me.XrTableRow13.Name = "XrTableRow13"
+        Me.XrTableRow13.Size = New System.Drawing.Size(667, 17)
+        Me.XrTableRow13.StylePriority.UseBorders = False
+        '
+        'XrTableCell25
+        '
+        Me.XrTableCell25.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell25.Name = "XrTableCell25"
+        Me.XrTableCell25.Size = New System.Drawing.Size(67, 17)
+        Me.XrTableCell25.StylePriority.UseTextAlignment = False
+        Me.XrTableCell25.Text = "CompId"
+        Me.XrTableCell25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell26
+        '
+        Me.XrTableCell26.Location = New System.Drawing.Point(67, 0)
+        Me.XrTableCell26.Name = "XrTableCell26"
+        Me.XrTableCell26.Size = New System.Drawing.Size(267, 17)
+        Me.XrTableCell26.StylePriority.UseTextAlignment = False
+        Me.XrTableCell26.Text = "Description"
+        Me.XrTableCell26.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell27
+        '
+        Me.XrTableCell27.Location = New System.Drawing.Point(334, 0)
+        Me.XrTableCell27.Name = "XrTableCell27"
+        Me.XrTableCell27.Size = New System.Drawing.Size(74, 17)
+        Me.XrTableCell27.Text = "Unit"
+        '
+        'XrTableCell28
+        '
+        Me.XrTableCell28.Location = New System.Drawing.Point(408, 0)
+        Me.XrTableCell28.Name = "XrTableCell28"
+        Me.XrTableCell28.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell28.Text = "Rate"
+        '
+        'XrTableCell29
+        '
+        Me.XrTableCell29.Location = New System.Drawing.Point(491, 0)
+        Me.XrTableCell29.Name = "XrTableCell29"
+        Me.XrTableCell29.Size = New System.Drawing.Size(84, 17)
+        Me.XrTableCell29.Text = "Quantity"
+        '
+        'XrTableCell30
+        '
+        Me.XrTableCell30.Location = New System.Drawing.Point(575, 0)
+        Me.XrTableCell30.Name = "XrTableCell30"
+        Me.XrTableCell30.Size = New System.Drawing.Size(92, 17)
+        Me.XrTableCell30.Text = "Amount"
+        '
+        'XrLine3
+        '
+        Me.XrLine3.Location = New System.Drawing.Point(0, 17)
+        Me.XrLine3.Name = "XrLine3"
+        Me.XrLine3.Size = New System.Drawing.Size(667, 9)
+        '
+        'XrTable4
+        '
+        Me.XrTable4.Location = New System.Drawing.Point(0, 0)
+        Me.XrTable4.Name = "XrTable4"
+        Me.XrTable4.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrTable4.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow8})
+        Me.XrTable4.Size = New System.Drawing.Size(658, 17)
+        Me.XrTable4.StylePriority.UsePadding = False
+        '
+        'XrTableRow8
+        '
+        Me.XrTableRow8.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell1, Me.XrTableCell2})
+        Me.XrTableRow8.Name = "XrTableRow8"
+        Me.XrTableRow8.Size = New System.Drawing.Size(658, 17)
+        '
+        'XrTableCell1
+        '
+        Me.XrTableCell1.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Italic)
+        Me.XrTableCell1.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell1.Name = "XrTableCell1"
+        Me.XrTableCell1.Size = New System.Drawing.Size(33, 17)
+        Me.XrTableCell1.StylePriority.UseFont = False
+        Me.XrTableCell1.Text = "N/W:"
+        '
+        'XrTableCell2
+        '
+        Me.XrTableCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EstData.NameOfWork", "")})
+        Me.XrTableCell2.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Italic)
+        Me.XrTableCell2.Location = New System.Drawing.Point(33, 0)
+        Me.XrTableCell2.Name = "XrTableCell2"
+        Me.XrTableCell2.Size = New System.Drawing.Size(625, 17)
+        Me.XrTableCell2.StylePriority.UseFont = False
+        Me.XrTableCell2.StylePriority.UseTextAlignment = False
+        Me.XrTableCell2.Text = "XrTableCell2"
+        Me.XrTableCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLine4, Me.XrLabel6, Me.XrPageInfo1})
+        Me.PageFooter.Height = 27
+        Me.PageFooter.Name = "PageFooter"
+        Me.PageFooter.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.PageFooter.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrLine4
+        '
+        Me.XrLine4.Location = New System.Drawing.Point(0, 0)
+        Me.XrLine4.Name = "XrLine4"
+        Me.XrLine4.Size = New System.Drawing.Size(667, 9)
+        '
+        'XrLabel6
+        '
+        Me.XrLabel6.Location = New System.Drawing.Point(283, 9)
+        Me.XrLabel6.Name = "XrLabel6"
+        Me.XrLabel6.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel6.Size = New System.Drawing.Size(58, 17)
+        Me.XrLabel6.StylePriority.UseTextAlignment = False
+        Me.XrLabel6.Text = "Page:"
+        Me.XrLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrPageInfo1
+        '
+        Me.XrPageInfo1.Format = "{0}/{N}"
+        Me.XrPageInfo1.Location = New System.Drawing.Point(342, 9)
+        Me.XrPageInfo1.Name = "XrPageInfo1"
+        Me.XrPageInfo1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrPageInfo1.Size = New System.Drawing.Size(58, 17)
+        Me.XrPageInfo1.StylePriority.UseTextAlignment = False
+        Me.XrPageInfo1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'CurrentEstDataSet1
+        '
+        Me.CurrentEstDataSet1.DataSetName = "CurrentEstDataSet"
+        Me.CurrentEstDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DetailReport
+        '
+        Me.DetailReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.ItemDetail, Me.GroupFooter1, Me.GroupHeader1})
+        Me.DetailReport.DataMember = "BML_BM.BML_BM_BasicMatLab"
+        Me.DetailReport.DataSource = Me.CurrentEstDataSet1
+        Me.DetailReport.Name = "DetailReport"
+        '
+        'ItemDetail
+        '
+        Me.ItemDetail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable1, Me.XrLabel5, Me.XrLabel4, Me.XrTable3})
+        Me.ItemDetail.Height = 124
+        Me.ItemDetail.Name = "ItemDetail"
+        Me.ItemDetail.SortFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("SortBy", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        '
+        'XrTable1
+        '
+        Me.XrTable1.Font = New System.Drawing.Font("Arial", 8.75!)
+        Me.XrTable1.Location = New System.Drawing.Point(492, 100)
+        Me.XrTable1.Name = "XrTable1"
+        Me.XrTable1.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow1})
+        Me.XrTable1.Size = New System.Drawing.Size(170, 20)
+        Me.XrTable1.StylePriority.UseFont = False
+        Me.XrTable1.StylePriority.UsePadding = False
+        '
+        'XrTableRow1
+        '
+        Me.XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.xrcRate, Me.xrcAmount})
+        Me.XrTableRow1.Name = "XrTableRow1"
+        Me.XrTableRow1.Size = New System.Drawing.Size(170, 20)
+        '
+        'xrcRate
+        '
+        Me.xrcRate.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.Quantity", "{0}")})
+        Me.xrcRate.Location = New System.Drawing.Point(0, 0)
+        Me.xrcRate.Name = "xrcRate"
+        Me.xrcRate.Size = New System.Drawing.Size(84, 20)
+        Me.xrcRate.StylePriority.UseTextAlignment = False
+        Me.xrcRate.Text = "xrcRate"
+        Me.xrcRate.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'xrcAmount
+        '
+        Me.xrcAmount.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.Amount", "{0:#,0}")})
+        Me.xrcAmount.Location = New System.Drawing.Point(84, 0)
+        Me.xrcAmount.Name = "xrcAmount"
+        Me.xrcAmount.Size = New System.Drawing.Size(86, 20)
+        Me.xrcAmount.StylePriority.UseTextAlignment = False
+        Me.xrcAmount.Text = "xrcAmount"
+        Me.xrcAmount.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrLabel5
+        '
+        Me.XrLabel5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_Items.EstItemNum", "")})
+        Me.XrLabel5.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.XrLabel5.Location = New System.Drawing.Point(325, 100)
+        Me.XrLabel5.Name = "XrLabel5"
+        Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrLabel5.Size = New System.Drawing.Size(158, 20)
+        Me.XrLabel5.StylePriority.UseFont = False
+        Me.XrLabel5.StylePriority.UsePadding = False
+        Me.XrLabel5.StylePriority.UseTextAlignment = False
+        Me.XrLabel5.Text = "XrLabel5"
+        Me.XrLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrLabel4
+        '
+        Me.XrLabel4.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.XrLabel4.Location = New System.Drawing.Point(200, 100)
+        Me.XrLabel4.Name = "XrLabel4"
+        Me.XrLabel4.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrLabel4.Size = New System.Drawing.Size(125, 20)
+        Me.XrLabel4.StylePriority.UseFont = False
+        Me.XrLabel4.StylePriority.UsePadding = False
+        Me.XrLabel4.Text = "Estimate Item No:"
+        '
+        'XrTable3
+        '
+        Me.XrTable3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable3.Location = New System.Drawing.Point(8, 8)
+        Me.XrTable3.Name = "XrTable3"
+        Me.XrTable3.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrTable3.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow3, Me.XrTableRow7, Me.XrTableRow6, Me.XrTableRow5, Me.XrTableRow4})
+        Me.XrTable3.Size = New System.Drawing.Size(483, 85)
+        Me.XrTable3.StylePriority.UseFont = False
+        Me.XrTable3.StylePriority.UsePadding = False
+        '
+        'XrTableRow3
+        '
+        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell7, Me.XrTableCell8})
+        Me.XrTableRow3.Name = "XrTableRow3"
+        Me.XrTableRow3.Size = New System.Drawing.Size(483, 17)
+        '
+        'XrTableCell7
+        '
+        Me.XrTableCell7.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.ItemNum1", "")})
+        Me.XrTableCell7.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell7.Name = "XrTableCell7"
+        Me.XrTableCell7.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell7.Text = "XrTableCell7"
+        '
+        'XrTableCell8
+        '
+        Me.XrTableCell8.CanGrow = False
+        Me.XrTableCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.Desc1", "")})
+        Me.XrTableCell8.Location = New System.Drawing.Point(83, 0)
+        Me.XrTableCell8.Multiline = True
+        Me.XrTableCell8.Name = "XrTableCell8"
+        Me.XrTableCell8.Size = New System.Drawing.Size(400, 17)
+        Me.XrTableCell8.StylePriority.UseTextAlignment = False
+        Me.XrTableCell8.Text = "XrTableCell8"
+        Me.XrTableCell8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'XrTableRow7
+        '
+        Me.XrTableRow7.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell15, Me.XrTableCell16})
+        Me.XrTableRow7.Name = "XrTableRow7"
+        Me.XrTableRow7.Size = New System.Drawing.Size(483, 17)
+        '
+        'XrTableCell15
+        '
+        Me.XrTableCell15.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.ItemNum2", "")})
+        Me.XrTableCell15.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell15.Name = "XrTableCell15"
+        Me.XrTableCell15.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell15.Text = "XrTableCell15"
+        '
+        'XrTableCell16
+        '
+        Me.XrTableCell16.CanGrow = False
+        Me.XrTableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.Desc2", "")})
+        Me.XrTableCell16.Location = New System.Drawing.Point(83, 0)
+        Me.XrTableCell16.Multiline = True
+        Me.XrTableCell16.Name = "XrTableCell16"
+        Me.XrTableCell16.Size = New System.Drawing.Size(400, 17)
+        Me.XrTableCell16.StylePriority.UseTextAlignment = False
+        Me.XrTableCell16.Text = "XrTableCell16"
+        Me.XrTableCell16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'XrTableRow6
+        '
+        Me.XrTableRow6.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell13, Me.XrTableCell14})
+        Me.XrTableRow6.Name = "XrTableRow6"
+        Me.XrTableRow6.Size = New System.Drawing.Size(483, 17)
+        '
+        'XrTableCell13
+        '
+        Me.XrTableCell13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.ItemNum3", "")})
+        Me.XrTableCell13.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell13.Name = "XrTableCell13"
+        Me.XrTableCell13.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell13.Text = "XrTableCell13"
+        '
+        'XrTableCell14
+        '
+        Me.XrTableCell14.CanGrow = False
+        Me.XrTableCell14.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.Desc3", "")})
+        Me.XrTableCell14.Location = New System.Drawing.Point(83, 0)
+        Me.XrTableCell14.Multiline = True
+        Me.XrTableCell14.Name = "XrTableCell14"
+        Me.XrTableCell14.Size = New System.Drawing.Size(400, 17)
+        Me.XrTableCell14.StylePriority.UseTextAlignment = False
+        Me.XrTableCell14.Text = "XrTableCell14"
+        Me.XrTableCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'XrTableRow5
+        '
+        Me.XrTableRow5.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell11, Me.XrTableCell12})
+        Me.XrTableRow5.Name = "XrTableRow5"
+        Me.XrTableRow5.Size = New System.Drawing.Size(483, 17)
+        '
+        'XrTableCell11
+        '
+        Me.XrTableCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.ItemNum4", "")})
+        Me.XrTableCell11.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell11.Name = "XrTableCell11"
+        Me.XrTableCell11.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell11.Text = "XrTableCell11"
+        '
+        'XrTableCell12
+        '
+        Me.XrTableCell12.CanGrow = False
+        Me.XrTableCell12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.Desc4", "")})
+        Me.XrTableCell12.Location = New System.Drawing.Point(83, 0)
+        Me.XrTableCell12.Multiline = True
+        Me.XrTableCell12.Name = "XrTableCell12"
+        Me.XrTableCell12.Size = New System.Drawing.Size(400, 17)
+        Me.XrTableCell12.StylePriority.UseTextAlignment = False
+        Me.XrTableCell12.Text = "XrTableCell12"
+        Me.XrTableCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'XrTableRow4
+        '
+        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell9, Me.XrTableCell10})
+        Me.XrTableRow4.Name = "XrTableRow4"
+        Me.XrTableRow4.Size = New System.Drawing.Size(483, 17)
+        Me.XrTableRow4.Visible = False
+        '
+        'XrTableCell9
+        '
+        Me.XrTableCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.ItemNum5", "")})
+        Me.XrTableCell9.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell9.Name = "XrTableCell9"
+        Me.XrTableCell9.Size = New System.Drawing.Size(83, 17)
+        Me.XrTableCell9.Text = "XrTableCell9"
+        '
+        'XrTableCell10
+        '
+        Me.XrTableCell10.CanGrow = False
+        Me.XrTableCell10.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.BML_BM_BasicMatLab.BasicMatLab_ItemFullDesc.Desc5", "")})
+        Me.XrTableCell10.Location = New System.Drawing.Point(83, 0)
+        Me.XrTableCell10.Multiline = True
+        Me.XrTableCell10.Name = "XrTableCell10"
+        Me.XrTableCell10.Size = New System.Drawing.Size(400, 17)
+        Me.XrTableCell10.StylePriority.UseTextAlignment = False
+        Me.XrTableCell10.Text = "XrTableCell10"
+        Me.XrTableCell10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLine1, Me.XrTable6, Me.XrLine2})
+        Me.GroupFooter1.Height = 46
+        Me.GroupFooter1.Name = "GroupFooter1"
+        '
+        'XrLine1
+        '
+        Me.XrLine1.Location = New System.Drawing.Point(333, 0)
+        Me.XrLine1.Name = "XrLine1"
+        Me.XrLine1.Size = New System.Drawing.Size(333, 9)
+        '
+        'XrTable6
+        '
+        Me.XrTable6.Font = New System.Drawing.Font("Arial", 8.75!)
+        Me.XrTable6.Location = New System.Drawing.Point(0, 9)
+        Me.XrTable6.Name = "XrTable6"
+        Me.XrTable6.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 0, 0, 0, 100.0!)
+        Me.XrTable6.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow14})
+        Me.XrTable6.Size = New System.Drawing.Size(667, 20)
+        Me.XrTable6.StylePriority.UseFont = False
+        Me.XrTable6.StylePriority.UsePadding = False
+        '
+        'XrTableRow14
+        '
+        Me.XrTableRow14.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell35, Me.XrTableCell36, Me.XrTableCell37, Me.XrTableCell38, Me.XrTableCell39})
+        Me.XrTableRow14.Name = "XrTableRow14"
+        Me.XrTableRow14.Size = New System.Drawing.Size(667, 20)
+        '
+        'XrTableCell35
+        '
+        Me.XrTableCell35.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.fTotalBasicResCode", "")})
+        Me.XrTableCell35.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell35.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell35.Name = "XrTableCell35"
+        Me.XrTableCell35.Size = New System.Drawing.Size(333, 20)
+        Me.XrTableCell35.StylePriority.UseFont = False
+        Me.XrTableCell35.StylePriority.UseTextAlignment = False
+        Me.XrTableCell35.Text = "XrTableCell35"
+        Me.XrTableCell35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrTableCell36
+        '
+        Me.XrTableCell36.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.fUnit", "")})
+        Me.XrTableCell36.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell36.Location = New System.Drawing.Point(333, 0)
+        Me.XrTableCell36.Name = "XrTableCell36"
+        Me.XrTableCell36.Size = New System.Drawing.Size(75, 20)
+        Me.XrTableCell36.StylePriority.UseFont = False
+        Me.XrTableCell36.StylePriority.UseTextAlignment = False
+        Me.XrTableCell36.Text = "XrTableCell36"
+        Me.XrTableCell36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrTableCell37
+        '
+        Me.XrTableCell37.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.Rate", "{0:0.00}")})
+        Me.XrTableCell37.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell37.Location = New System.Drawing.Point(408, 0)
+        Me.XrTableCell37.Name = "XrTableCell37"
+        Me.XrTableCell37.Size = New System.Drawing.Size(83, 20)
+        Me.XrTableCell37.StylePriority.UseFont = False
+        Me.XrTableCell37.StylePriority.UseTextAlignment = False
+        Me.XrTableCell37.Text = "XrTableCell37"
+        Me.XrTableCell37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrTableCell38
+        '
+        Me.XrTableCell38.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.Quantity", "{0}")})
+        Me.XrTableCell38.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell38.Location = New System.Drawing.Point(491, 0)
+        Me.XrTableCell38.Name = "XrTableCell38"
+        Me.XrTableCell38.Size = New System.Drawing.Size(83, 20)
+        Me.XrTableCell38.StylePriority.UseFont = False
+        Me.XrTableCell38.StylePriority.UseTextAlignment = False
+        Me.XrTableCell38.Text = "XrTableCell38"
+        Me.XrTableCell38.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrTableCell39
+        '
+        Me.XrTableCell39.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.Amount", "{0:#,0}")})
+        Me.XrTableCell39.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell39.Location = New System.Drawing.Point(574, 0)
+        Me.XrTableCell39.Name = "XrTableCell39"
+        Me.XrTableCell39.Size = New System.Drawing.Size(93, 20)
+        Me.XrTableCell39.StylePriority.UseFont = False
+        Me.XrTableCell39.StylePriority.UseTextAlignment = False
+        Me.XrTableCell39.Text = "XrTableCell39"
+        Me.XrTableCell39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrLine2
+        '
+        Me.XrLine2.Location = New System.Drawing.Point(0, 29)
+        Me.XrLine2.Name = "XrLine2"
+        Me.XrLine2.Size = New System.Drawing.Size(667, 9)
+        '
+        'GroupHeader1
+        '
+        Me.GroupHeader1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable2})
+        Me.GroupHeader1.Height = 22
+        Me.GroupHeader1.Name = "GroupHeader1"
+        '
+        'XrTable2
+        '
+        Me.XrTable2.Font = New System.Drawing.Font("Arial", 8.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTable2.Location = New System.Drawing.Point(0, 0)
+        Me.XrTable2.Name = "XrTable2"
+        Me.XrTable2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow2})
+        Me.XrTable2.Size = New System.Drawing.Size(417, 20)
+        Me.XrTable2.StylePriority.UseFont = False
+        '
+        'XrTableRow2
+        '
+        Me.XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.xrcComp, Me.xrcDescription})
+        Me.XrTableRow2.Name = "XrTableRow2"
+        Me.XrTableRow2.Size = New System.Drawing.Size(417, 20)
+        '
+        'xrcComp
+        '
+        Me.xrcComp.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.CompId", "")})
+        Me.xrcComp.Font = New System.Drawing.Font("Arial", 8.75!, CType(((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic) _
+                        Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.xrcComp.Location = New System.Drawing.Point(0, 0)
+        Me.xrcComp.Name = "xrcComp"
+        Me.xrcComp.Size = New System.Drawing.Size(45, 20)
+        Me.xrcComp.StylePriority.UseFont = False
+        Me.xrcComp.Text = "xrcComp"
+        '
+        'xrcDescription
+        '
+        Me.xrcDescription.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BML_BM.CompDesc", "")})
+        Me.xrcDescription.Font = New System.Drawing.Font("Arial", 8.75!, CType(((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic) _
+                        Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.xrcDescription.Location = New System.Drawing.Point(45, 0)
+        Me.xrcDescription.Multiline = True
+        Me.xrcDescription.Name = "xrcDescription"
+        Me.xrcDescription.Size = New System.Drawing.Size(372, 20)
+        Me.xrcDescription.StylePriority.UseFont = False
+        Me.xrcDescription.StylePriority.UseTextAlignment = False
+        Me.xrcDescription.Text = "xrcDescription"
+        Me.xrcDescription.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopJustify
+        '
+        'fUnit
+        '
+        Me.fUnit.DataMember = "BML_BM"
+        Me.fUnit.DataSource = Me.CurrentEstDataSet1
+        Me.fUnit.Expression = "Iif([nUnit] == 1,[UnitDesc]  ,[nUnit] + ' ' + [UnitDesc] )"
+        Me.fUnit.Name = "fUnit"
+        '
+        'FormattingRule1
+        '
+        Me.FormattingRule1.Name = "FormattingRule1"
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel1})
+        Me.ReportHeader.Height = 39
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'XrLabel1
+        '
+        Me.XrLabel1.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel1.Location = New System.Drawing.Point(0, 8)
+        Me.XrLabel1.Name = "XrLabel1"
+        Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel1.Size = New System.Drawing.Size(667, 25)
+        Me.XrLabel1.StylePriority.UseFont = False
+        Me.XrLabel1.StylePriority.UseTextAlignment = False
+        Me.XrLabel1.Text = "TOTAL BASIC RESOURCES BY RESOURCE CODE"
+        Me.XrLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTableStamps2, Me.XrTableStamps1})
+        Me.ReportFooter.Height = 258
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'XrTableStamps2
+        '
+        Me.XrTableStamps2.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableStamps2.KeepTogether = True
+        Me.XrTableStamps2.Location = New System.Drawing.Point(0, 133)
+        Me.XrTableStamps2.Name = "XrTableStamps2"
+        Me.XrTableStamps2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow9, Me.XrTableRow10, Me.XrTableRow11, Me.XrTableRow12})
+        Me.XrTableStamps2.Size = New System.Drawing.Size(667, 125)
+        Me.XrTableStamps2.StylePriority.UseFont = False
+        Me.XrTableStamps2.Visible = False
+        '
+        'XrTableRow9
+        '
+        Me.XrTableRow9.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell17, Me.XrTableCell18})
+        Me.XrTableRow9.Name = "XrTableRow9"
+        Me.XrTableRow9.Size = New System.Drawing.Size(667, 71)
+        '
+        'XrTableCell17
+        '
+        Me.XrTableCell17.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell17.Name = "XrTableCell17"
+        Me.XrTableCell17.Size = New System.Drawing.Size(325, 71)
+        Me.XrTableCell17.StylePriority.UseTextAlignment = False
+        Me.XrTableCell17.Text = " "
+        Me.XrTableCell17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell18
+        '
+        Me.XrTableCell18.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell18.Name = "XrTableCell18"
+        Me.XrTableCell18.Size = New System.Drawing.Size(342, 71)
+        Me.XrTableCell18.StylePriority.UseTextAlignment = False
+        Me.XrTableCell18.Text = " "
+        Me.XrTableCell18.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableRow10
+        '
+        Me.XrTableRow10.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell19, Me.XrTableCell20})
+        Me.XrTableRow10.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableRow10.Name = "XrTableRow10"
+        Me.XrTableRow10.Size = New System.Drawing.Size(667, 18)
+        Me.XrTableRow10.StylePriority.UseFont = False
+        '
+        'XrTableCell19
+        '
+        Me.XrTableCell19.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell19.Multiline = True
+        Me.XrTableCell19.Name = "XrTableCell19"
+        Me.XrTableCell19.Size = New System.Drawing.Size(325, 18)
+        Me.XrTableCell19.StylePriority.UseTextAlignment = False
+        Me.XrTableCell19.Text = " "
+        Me.XrTableCell19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell20
+        '
+        Me.XrTableCell20.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableCell20.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell20.Name = "XrTableCell20"
+        Me.XrTableCell20.Size = New System.Drawing.Size(342, 18)
+        Me.XrTableCell20.StylePriority.UseFont = False
+        Me.XrTableCell20.StylePriority.UseTextAlignment = False
+        Me.XrTableCell20.Text = " "
+        Me.XrTableCell20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableRow11
+        '
+        Me.XrTableRow11.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell21, Me.XrTableCell22})
+        Me.XrTableRow11.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableRow11.Name = "XrTableRow11"
+        Me.XrTableRow11.Size = New System.Drawing.Size(667, 18)
+        Me.XrTableRow11.StylePriority.UseFont = False
+        '
+        'XrTableCell21
+        '
+        Me.XrTableCell21.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell21.Name = "XrTableCell21"
+        Me.XrTableCell21.Size = New System.Drawing.Size(325, 18)
+        Me.XrTableCell21.StylePriority.UseTextAlignment = False
+        Me.XrTableCell21.Text = " "
+        Me.XrTableCell21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell22
+        '
+        Me.XrTableCell22.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell22.Name = "XrTableCell22"
+        Me.XrTableCell22.Size = New System.Drawing.Size(342, 18)
+        Me.XrTableCell22.StylePriority.UseTextAlignment = False
+        Me.XrTableCell22.Text = " "
+        Me.XrTableCell22.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableRow12
+        '
+        Me.XrTableRow12.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell23, Me.XrTableCell24})
+        Me.XrTableRow12.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableRow12.Name = "XrTableRow12"
+        Me.XrTableRow12.Size = New System.Drawing.Size(667, 18)
+        Me.XrTableRow12.StylePriority.UseFont = False
+        '
+        'XrTableCell23
+        '
+        Me.XrTableCell23.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell23.Name = "XrTableCell23"
+        Me.XrTableCell23.Size = New System.Drawing.Size(325, 18)
+        Me.XrTableCell23.StylePriority.UseTextAlignment = False
+        Me.XrTableCell23.Text = " "
+        Me.XrTableCell23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell24
+        '
+        Me.XrTableCell24.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell24.Name = "XrTableCell24"
+        Me.XrTableCell24.Size = New System.Drawing.Size(342, 18)
+        Me.XrTableCell24.StylePriority.UseTextAlignment = False
+        Me.XrTableCell24.Text = " "
+        Me.XrTableCell24.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableStamps1
+        '
+        Me.XrTableStamps1.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.XrTableStamps1.KeepTogether = True
+        Me.XrTableStamps1.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableStamps1.Name = "XrTableStamps1"
+        Me.XrTableStamps1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.xrrTop1, Me.xrrTop2, Me.xrrBottom1, Me.xrrBottom2})
+        Me.XrTableStamps1.Size = New System.Drawing.Size(667, 125)
+        Me.XrTableStamps1.StylePriority.UseFont = False
+        Me.XrTableStamps1.Visible = False
+        '
+        'xrrTop1
+        '
+        Me.xrrTop1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell3, Me.XrTableCell4})
+        Me.xrrTop1.Name = "xrrTop1"
+        Me.xrrTop1.Size = New System.Drawing.Size(667, 71)
+        '
+        'XrTableCell3
+        '
+        Me.XrTableCell3.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell3.Name = "XrTableCell3"
+        Me.XrTableCell3.Size = New System.Drawing.Size(325, 71)
+        Me.XrTableCell3.StylePriority.UseTextAlignment = False
+        Me.XrTableCell3.Text = " "
+        Me.XrTableCell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell4
+        '
+        Me.XrTableCell4.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.Size = New System.Drawing.Size(342, 71)
+        Me.XrTableCell4.StylePriority.UseTextAlignment = False
+        Me.XrTableCell4.Text = " "
+        Me.XrTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'xrrTop2
+        '
+        Me.xrrTop2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.xrcTopLeft, Me.xrcTopRight})
+        Me.xrrTop2.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.xrrTop2.Name = "xrrTop2"
+        Me.xrrTop2.Size = New System.Drawing.Size(667, 18)
+        Me.xrrTop2.StylePriority.UseFont = False
+        '
+        'xrcTopLeft
+        '
+        Me.xrcTopLeft.Location = New System.Drawing.Point(0, 0)
+        Me.xrcTopLeft.Multiline = True
+        Me.xrcTopLeft.Name = "xrcTopLeft"
+        Me.xrcTopLeft.Size = New System.Drawing.Size(325, 18)
+        Me.xrcTopLeft.StylePriority.UseTextAlignment = False
+        Me.xrcTopLeft.Text = " "
+        Me.xrcTopLeft.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'xrcTopRight
+        '
+        Me.xrcTopRight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.xrcTopRight.Location = New System.Drawing.Point(325, 0)
+        Me.xrcTopRight.Name = "xrcTopRight"
+        Me.xrcTopRight.Size = New System.Drawing.Size(342, 18)
+        Me.xrcTopRight.StylePriority.UseFont = False
+        Me.xrcTopRight.StylePriority.UseTextAlignment = False
+        Me.xrcTopRight.Text = " "
+        Me.xrcTopRight.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'xrrBottom1
+        '
+        Me.xrrBottom1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell5, Me.XrTableCell6})
+        Me.xrrBottom1.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.xrrBottom1.Name = "xrrBottom1"
+        Me.xrrBottom1.Size = New System.Drawing.Size(667, 18)
+        Me.xrrBottom1.StylePriority.UseFont = False
+        '
+        'XrTableCell5
+        '
+        Me.XrTableCell5.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell5.Name = "XrTableCell5"
+        Me.XrTableCell5.Size = New System.Drawing.Size(325, 18)
+        Me.XrTableCell5.StylePriority.UseTextAlignment = False
+        Me.XrTableCell5.Text = " "
+        Me.XrTableCell5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableCell6
+        '
+        Me.XrTableCell6.Location = New System.Drawing.Point(325, 0)
+        Me.XrTableCell6.Name = "XrTableCell6"
+        Me.XrTableCell6.Size = New System.Drawing.Size(342, 18)
+        Me.XrTableCell6.StylePriority.UseTextAlignment = False
+        Me.XrTableCell6.Text = " "
+        Me.XrTableCell6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'xrrBottom2
+        '
+        Me.xrrBottom2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.xrcBottomLeft, Me.xrcBottomRight})
+        Me.xrrBottom2.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.xrrBottom2.Name = "xrrBottom2"
+        Me.xrrBottom2.Size = New System.Drawing.Size(667, 18)
+        Me.xrrBottom2.StylePriority.UseFont = False
+        '
+        'xrcBottomLeft
+        '
+        Me.xrcBottomLeft.Location = New System.Drawing.Point(0, 0)
+        Me.xrcBottomLeft.Name = "xrcBottomLeft"
+        Me.xrcBottomLeft.Size = New System.Drawing.Size(325, 18)
+        Me.xrcBottomLeft.StylePriority.UseTextAlignment = False
+        Me.xrcBottomLeft.Text = " "
+        Me.xrcBottomLeft.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'xrcBottomRight
+        '
+        Me.xrcBottomRight.Location = New System.Drawing.Point(325, 0)
+        Me.xrcBottomRight.Name = "xrcBottomRight"
+        Me.xrcBottomRight.Size = New System.Drawing.Size(342, 18)
+        Me.xrcBottomRight.StylePriority.UseTextAlignment = False
+        Me.xrcBottomRight.Text = " "
+        Me.xrcBottomRight.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'fTotalBasicResCode
+        '
+        Me.fTotalBasicResCode.DataMember = "BML_BM"
+        Me.fTotalBasicResCode.DataSource = Me.CurrentEstDataSet1
+        Me.fTotalBasicResCode.Expression = "'Total for Basic Resource Code : ' + [CompId] + ' = '"
+        Me.fTotalBasicResCode.Name = "fTotalBasicResCode"
+        '
+        'xrTotalBasicResByRateCode
+        '
+        Me.BackColor = System.Drawing.Color.White
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.PageHeader, Me.PageFooter, Me.DetailReport, Me.ReportHeader, Me.ReportFooter})
+        Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.fUnit, Me.fTotalBasicResCode})
+        Me.DataMember = "BML_BM"
+        Me.DataSource = Me.CurrentEstDataSet1
+        Me.DataSourceSchema = resources.GetString("$this.DataSourceSchema")
+        Me.FormattingRuleSheet.AddRange(New DevExpress.XtraReports.UI.FormattingRule() {Me.FormattingRule1})
+        Me.Margins = New System.Drawing.Printing.Margins(80, 80, 80, 80)
+        Me.PageHeight = 1169
+        Me.PageWidth = 827
+        Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.Version = "8.3"
+        CType(Me.XrTable5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CurrentEstDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTableStamps2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTableStamps1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents CurrentEstDataSet1 As torriVio.CurrentEstDataSet
+    Friend WithEvents DetailReport As DevExpress.XtraReports.UI.DetailReportBand
+    Friend WithEvents ItemDetail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents fUnit As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents GroupFooter1 As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents FormattingRule1 As DevExpress.XtraReports.UI.FormattingRule
+    Friend WithEvents XrLine2 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents XrLine3 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrTable4 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow8 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLine4 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
+    Friend WithEvents XrTableStamps2 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow9 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell17 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell18 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow10 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell19 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell20 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow11 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell21 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell22 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow12 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell23 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell24 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableStamps1 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents xrrTop1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrrTop2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrcTopLeft As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrcTopRight As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrrBottom1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrrBottom2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrcBottomLeft As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrcBottomRight As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable5 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow13 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell25 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell26 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell27 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell28 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell29 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell30 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable3 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow3 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell8 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow7 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell15 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell16 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell13 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell14 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow5 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell11 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell12 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow4 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell9 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell10 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable1 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrcRate As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrcAmount As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLine1 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrTable6 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow14 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell35 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell36 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell37 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell38 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell39 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GroupHeader1 As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents fTotalBasicResCode As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrcComp As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrcDescription As DevExpress.XtraReports.UI.XRTableCell
+End Class
