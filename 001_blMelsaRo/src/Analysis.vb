@@ -225,9 +225,7 @@ Public Class Analysis
             tdrComp(ntdrIndex).Item("cDescription") = "TOTAL"
             ntdrIndex += 1
 
-            If WCCPOH = WCCPOHenum.NOWCCPOH Then
-                dTotal = dTotal / drItem("nDetCostFor")
-            Else
+            If WCCPOH <> WCCPOHenum.NOWCCPOH Then
                 'we need to add water charges @1% and also CP and OH @15% here
                 'changed on 9 Jan 2010
                 decWC = Math.Round(CDec(dTotal - dATotal) * 0.01, 2)
@@ -482,7 +480,7 @@ Public Class Analysis
                 drNewBM("UnitDesc") = pdrItem("Unit")
                 drNewBM("Rate") = dTotal
                 drNewBM("Analyse") = True
-                drNewBM("CompType") = CompTypeCode.ECI
+                drNewBM("CompType") = CompTypes.SubAI
                 drNewBM("ItemTyp") = pdrItem("ItemTyp")
                 BMTable.Rows.Add(drNewBM)
             End If

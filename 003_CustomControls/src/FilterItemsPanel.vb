@@ -316,7 +316,7 @@ Public Class FilterItemsPanel
                 Dim posStart As Integer
                 Dim posEnd As Integer
 
-                If subHeadCode.Contains("(") Then
+                If isEstimate Then
                     posStart = subHeadCode.IndexOf("("c) + 1 'Position of "(" in string "subHeadCode"
                     posEnd = subHeadCode.IndexOf(")"c) 'Position of ")" in string "subHeadCode"
                 Else
