@@ -480,7 +480,7 @@ Public Class Analysis
                 drNewBM("UnitDesc") = pdrItem("Unit")
                 drNewBM("Rate") = dTotal
                 drNewBM("Analyse") = True
-                drNewBM("CompType") = CompTypes.SubAI
+                drNewBM("CompType") = CustomControls.CompTypes.SubAI
                 drNewBM("ItemTyp") = pdrItem("ItemTyp")
                 BMTable.Rows.Add(drNewBM)
             End If

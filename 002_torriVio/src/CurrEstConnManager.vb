@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' Holds the single connection shared by every table adapter of the current estimate, so they all
@@ -8,7 +8,7 @@ Public Class CurrEstConnManager
 
     'Current Estiamte Current Connection 
     Public CurrEstConnStr As String
-    Public CEconnection As OleDbConnection
+    Public CEconnection As SqliteConnection
 
     ''' <summary>
     ''' CEconnection is Nothing until CurrEstConnStrProperty is set, so this throws before that. The
@@ -36,11 +36,10 @@ Public Class CurrEstConnManager
         End Get
         Set(ByVal Value As String)
             ' Value is inserted unquoted, so it must be a bare file path.
-            CurrEstConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Value & _
-                ";Jet OLEDB:Database Password=ESTIMATE_DB_PASSWORD;"
+            CurrEstConnStr = "Data Source=" & Value.Replace("\", "/")
             ' Each Set makes a new connection without closing the old one. Close first, then call
             ' SetConnection again, because adapters keep the object they were given.
-            CEconnection = New OleDbConnection(CurrEstConnStr)
+            CEconnection = New SqliteConnection(CurrEstConnStr)
         End Set
     End Property
 

@@ -6,7 +6,7 @@ Partial Public Class EstMasterDataSet
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddItemFullDescRow(ByVal parentDSRRowByDSR_ItemFullDesc As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc1 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc2 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc3 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc4 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc5 As DSRRow, ByVal SortBy As String) As ItemFullDescRow
+        Public Overloads Function AddItemFullDescRow(ByVal parentDSRRowByDSR_ItemFullDesc As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc1 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc2 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc3 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc4 As DSRRow, ByVal parentDSRRowByDSR_ItemFullDesc5 As DSRRow, ByVal SortBy As String) As ItemFullDescRow
             Dim rowItemFullDescRow As ItemFullDescRow = CType(Me.NewRow,ItemFullDescRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, SortBy, Nothing, Nothing, Nothing, Nothing, Nothing}
             If (Not (parentDSRRowByDSR_ItemFullDesc) Is Nothing) Then

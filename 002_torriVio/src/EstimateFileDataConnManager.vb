@@ -1,14 +1,14 @@
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Holds the estimate file catalogue connection and a separate backup connection. Both use the same
-''' password setting, but each gets its own path.
+''' Holds the estimate file catalogue connection and a separate backup connection. Each gets its own
+''' path.
 ''' </summary>
 Public Class EstimateFileDataConnManager
 
     ' Estimate File Data Connection 
     Public EstimateFileDataConnStr As String
-    Public EFDconnection As OleDbConnection
+    Public EFDconnection As SqliteConnection
 
 
     ''' <summary>
@@ -32,11 +32,10 @@ Public Class EstimateFileDataConnManager
         Set(ByVal Value As String)
             ' Value is inserted unquoted, so it must be a bare file path. The getter returns this
             ' full string.
-            EstimateFileDataConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Value & _
-                ";Jet OLEDB:Database Password=ADMIN_DB_PASSWORD;"
+            EstimateFileDataConnStr = "Data Source=" & Value.Replace("\", "/")
             ' Replaces the connection without closing the old one. Close first and run
             ' SetConnection again, since adapters keep the earlier object.
-            EFDconnection = New OleDbConnection(EstimateFileDataConnStr)
+            EFDconnection = New SqliteConnection(EstimateFileDataConnStr)
         End Set
     End Property
 
@@ -73,7 +72,7 @@ Public Class EstimateFileDataConnManager
     ''' catalogue.
     ''' </summary>
     Public BackUpConnStr As String
-    Public BackUpconnection As OleDbConnection
+    Public BackUpconnection As SqliteConnection
 
 
     ''' <summary>
@@ -94,11 +93,10 @@ Public Class EstimateFileDataConnManager
             Return BackUpConnStr
         End Get
         Set(ByVal Value As String)
-            BackUpConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Value & _
-                ";Jet OLEDB:Database Password=ADMIN_DB_PASSWORD;"
+            BackUpConnStr = "Data Source=" & Value.Replace("\", "/")
             ' Same rule as the catalogue connection: close first, then point
             ' BackUpListTableAdapter at the new object again.
-            BackUpconnection = New OleDbConnection(BackUpConnStr)
+            BackUpconnection = New SqliteConnection(BackUpConnStr)
         End Set
     End Property
 

@@ -19,6 +19,10 @@ Partial Public Class xrJustStatement
     Friend WithEvents fL1ECPTperLabel As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents fL1JustPerLabel As DevExpress.XtraReports.UI.CalculatedField
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         ' Shows the sub head number and name in the group header.
 

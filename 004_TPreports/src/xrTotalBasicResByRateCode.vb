@@ -1,5 +1,9 @@
 Public Class xrTotalBasicResByRateCode
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub ItemDetail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles ItemDetail.BeforePrint
         Try
             Dim cRowsDescs As DataRow()
