@@ -4,13 +4,15 @@
 ' (ReportPreviewForm) in place of the print preview:
 '   the watermark text, the report header, the page header, then for each row of the DataMember
 '   table's DefaultView (as the caller filtered and sorted it): the group headers whose group
-'   changes, the detail band, the detail-report bands over the row's child rows, the group footers
-'   whose group ends; then the report footer and the page footer.
+'   changes, the detail band, the detail-report bands over the row's child rows (sorted by the
+'   detail report's group and sort fields), the group footers whose group ends; then the report
+'   footer and the page footer.
 ' Each band raises BeforePrint before and AfterPrint after it is laid out, with GetCurrentRow() on
 ' the current DataRowView. Bound controls get their Text from their XRBinding; each visible band
 ' prints one line of its visible labels' and cells' texts (" | " between them).
-' Calculated fields, sort fields, page layout, fonts, borders and formatting rules are only kept,
-' not drawn; a binding to a calculated field leaves the text empty.
+' Calculated fields, the sort fields of the report's own detail band, page layout, fonts, borders
+' and formatting rules are only kept, not drawn; a binding to a calculated field leaves the text
+' empty.
 
 Imports System.ComponentModel
 Imports System.Drawing.Printing
@@ -357,15 +359,24 @@ Namespace DevExpress.XtraReports.UI
         Private Sub PrintDetailReport(ByVal detailReport As DetailReportBand, ByVal parent As DataContext)
             Dim path As String = detailReport.DataMember
             If path.StartsWith(parent.Member & ".", StringComparison.OrdinalIgnoreCase) Then path = path.Substring(parent.Member.Length + 1)
+            ' The child rows are sorted by the detail report's group fields, then its detail band's sort fields.
+            Dim sortFields As List(Of GroupField) = detailReport.Bands.OfType(Of GroupHeaderBand).OrderByDescending(Function(h) h.Level).SelectMany(Function(h) h.GroupFields) _
+                .Concat(detailReport.Bands.OfType(Of DetailBand).SelectMany(Function(d) d.SortFields)).ToList()
             Dim rows As New List(Of DataRowView) From {parent.Row}
             For Each relation As String In path.Split("."c)
-                rows = rows.SelectMany(Function(r) r.CreateChildView(relation).Cast(Of DataRowView)).ToList()
+                rows = rows.SelectMany(Function(r) SortedView(r.CreateChildView(relation), sortFields).Cast(Of DataRowView)).ToList()
             Next
             Dim context As New DataContext With {.Member = detailReport.DataMember}
             contexts.Add(context)
             PrintRows(detailReport.Bands, rows, context, Sub(row) detailReport.currentRowView = row)
             contexts.Remove(context)
         End Sub
+
+        Private Function SortedView(ByVal view As DataView, ByVal sortFields As List(Of GroupField)) As DataView
+            view.Sort = String.Join(",", sortFields.Where(Function(f) view.Table.Columns.Contains(f.FieldName)) _
+                .Select(Function(f) "[" & f.FieldName & "]" & If(f.SortOrder = XRColumnSortOrder.Descending, " DESC", "")))
+            Return view
+        End Function
 
         Private Sub PrintBands(ByVal bands As IEnumerable(Of Band))
             For Each band As Band In bands

@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Imports DevExpress.XtraReports.UI
 Imports DevExpress.XtraPrinting
-Imports System.ComponentModel
+Imports ComponentModel = System.ComponentModel
 
 Partial Public Class xrJustStatement
     Inherits DevExpress.XtraReports.UI.XtraReport

@@ -41,10 +41,10 @@ Public Class xrNITsch
                     XrTableRowItem2.Visible = True
                 Else
                     ' A rate of 12.5 prints as 12.50.
-                    XrTableCellRateInFig.Text = Format(drSchItem.Item("Rate"), "0.00")
+                    XrTableCellRateInFig.Text = Strings.Format(drSchItem.Item("Rate"), "0.00")
                     XrTableCellRateInWords.Text = oEstimate.GetRateinWords(drSchItem.Item("Rate"))
                     ' A zero amount prints blank, and 1234567 prints as 1,234,567.
-                    XrTableCellAmount.Text = Format(drSchItem.Item("Amount"), "###,###,###")
+                    XrTableCellAmount.Text = Strings.Format(drSchItem.Item("Amount"), "###,###,###")
                 End If
                 XrLineItem.Visible = True
             Else
