@@ -439,6 +439,7 @@ Public Class Analysis
                 Else
                     MessageBox.Show("Could not find the variable: " & VarList(nvarCount) & " in Item No. " & pItemNum)
                     vartotal = 1
+                    strSubTemp = Format(vartotal, "#########0.00")
                 End If
                 strFinal = strFinal.Replace(VarList(nvarCount), strSubTemp)
             End If

@@ -196,8 +196,8 @@ Public Class MasterDB
         For Each dr In drIt
             tOldItemNum = dr("ItemNum")
             nLenItemNum = tOldItemNum.Length()
-            ' The prefix pattern also returns the parent row itself, which is skipped below.
-            drS = ltable.Select("ItemNum like '" & tOldItemNum & "*'", "SortBy", DataViewRowState.CurrentRows)
+            ' The ".*" pattern takes the rows below the item only, not siblings (12.30 for 12.3).
+            drS = ltable.Select("ItemNum like '" & tOldItemNum & ".*'", "SortBy", DataViewRowState.CurrentRows)
             tNewItemNum = dr("NewItemNum")
             For Each drChild In drS
                 If drChild("ItemNum") = tOldItemNum Then Continue For
@@ -228,9 +228,9 @@ Public Class MasterDB
         Dim dr As DataRow
         Dim ltable As DataTable = GlobalValues.dsEstMaster.DSR
         Dim drIt() As DataRow
-        ' AND binds tighter than OR here. Quantity=2 rows are therefore taken whatever their
-        ' IncludeInEst value, while Quantity=1 rows need IncludeInEst=true.
-        drIt = ltable.Select("IncludeInEst=true and Quantity =1 or Quantity=2", "SortBy", DataViewRowState.CurrentRows)
+        ' The chosen rows (Quantity=1) and their planned children (Quantity=2), both with
+        ' IncludeInEst=true.
+        drIt = ltable.Select("IncludeInEst=true and (Quantity =1 or Quantity=2)", "SortBy", DataViewRowState.CurrentRows)
 
         For Each dr In drIt
             tOldItemNum = dr("ItemNum")
@@ -566,13 +566,13 @@ Public Class MasterDB
         Dim ItemNum As String
         Dim prevItNum As String = "9999999" ' not to be deleted
         Dim Y As Integer
-        ' Rows come in SortBy order, so descendants follow their ancestor. A row starting with the
-        ' previously processed number is skipped, because that row's ancestors have already been
-        ' checked.
+        ' Rows come in SortBy order, so descendants follow their ancestor. A row below the
+        ' previously processed number (that number and a ".") is skipped, because that row's
+        ' ancestors have already been checked.
         DrRow = pItemTable.Select(FilterPref & "DeleteItem = true and DeleteLev = 1", "SortBy", DataViewRowState.CurrentRows)
         For Each drowItem In DrRow
             ItemNum = drowItem("ItemNum")
-            If ItemNum.StartsWith(prevItNum) Then
+            If ItemNum.StartsWith(prevItNum & ".") Then
                 Continue For
             Else
                 ItemArr = GlobalValues.oEstimateCalc.GetItemComponents(ItemNum)

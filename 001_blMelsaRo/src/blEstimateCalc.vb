@@ -464,7 +464,7 @@ Public Class blEstimateCalc
         'some columns in dsr and dsr_bm tables are added dummy columns used only for processing. the changes to
         'these columns should be discarded
 
-        DiscardDummyColChanges(dsCurrEst.DSR, New String() {"IncludeInEst", "Quantity", "Analysis", "AnalysisLev", "DeleteItem", "DeleteLev", "CopyItem", "NewItemNum", "InEstimate"})
+        DiscardDummyColChanges(dsCurrEst.DSR, New String() {"IncludeInEst", "Quantity", "Analyse", "AnalysisLev", "DeleteItem", "DeleteLev", "CopyItem", "NewItemNum", "InEstimate"})
         DiscardDummyColChanges(dsCurrEst.DSR_BM, New String() {"Analyse"})
         DiscardDummyColChanges(dsCurrEst.Items, New String() {"AnalysisLev", "DeleteItem", "DeleteLev"})
         DiscardDummyColChanges(dsCurrEst.NS_BM, New String() {"Analyse"})
