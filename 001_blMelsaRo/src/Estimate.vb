@@ -264,7 +264,7 @@ Public Class Estimate
 
         Dim currPercentageCE As Double
 
-        If curAmount > 0 And TotalAmountCE > 0 Then
+        If TotalAmountCE > 0 Then
             For Each dr In drs
                 curAmount = dr.Item("Amount")
                 ' EstPer to three decimals: 538 of 10,760 gives 5.000.
@@ -274,7 +274,7 @@ Public Class Estimate
             Next
         End If
 
-        If curAmount > 0 Then
+        If TotalAmountCE > 0 Then
             CumEstPer = 0
             drs = dsCurrEst.Items.Select("IsRateItem=true", "EstPer DESC", DataViewRowState.CurrentRows)
 
