@@ -79,7 +79,7 @@ Namespace SpreadsheetGear.Windows.Forms
         Private Sub SaveClicked(ByVal sender As Object, ByVal e As EventArgs)
             grid.EndEdit()
             Using dialog As New SaveFileDialog
-                dialog.Filter = "Excel workbook (*.xlsx)|*.xlsx"
+                dialog.Filter = "*.xlsx|*.xlsx"
                 dialog.DefaultExt = "xlsx"
                 If dialog.ShowDialog(Me) = DialogResult.OK Then
                     workbookSet.ActiveWorkbook.Book.SaveAs(dialog.FileName)

@@ -431,13 +431,13 @@ Namespace SpreadsheetGear
         ''' </summary>
         Friend Shared Sub SetEntry(ByVal cell As IXLCell, ByVal value As Object)
             Dim number As Double
+            cell.Style.IncludeQuotePrefix = TypeOf value Is String AndAlso CStr(value).StartsWith("'")
             If value Is Nothing OrElse value Is DBNull.Value OrElse "".Equals(value) Then
                 cell.Value = Blank.Value
             ElseIf TypeOf value Is String Then
                 Dim text As String = CStr(value)
                 If text.StartsWith("'") Then
                     cell.Value = text.Substring(1)
-                    cell.Style.IncludeQuotePrefix = True
                 ElseIf Double.TryParse(text, NumberStyles.Float, CultureInfo.CurrentCulture, number) Then
                     cell.Value = number
                 Else
