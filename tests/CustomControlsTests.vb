@@ -5,16 +5,20 @@ Imports Xunit
 ' 003_CustomControls as a form uses it: a FilterItemsPanel over an items list, a PercentageBar drawn to a bitmap.
 Public Class CustomControlsTests
 
-    Private Shared Function NewItems() As BindingSource
-        Dim t As New DataTable("Items")
-        For Each c In {"ItemNum:String", "Description:String", "IsRateItem:Boolean", "ItemTyp:Int16", "SubHeadNo:Int16", "IncludeInEst:Boolean", "bQuantity:Double"}
-            t.Columns.Add(c.Split(":"c)(0), Type.GetType("System." & c.Split(":"c)(1)))
+    ' The items in the master's DSR (selected by IncludeInEst) or, for estimate, the estimate's Items
+    ' (selected by DeleteItem); 1 and 15.1 have no quantity.
+    Private Shared Function NewItems(Optional estimate As Boolean = False) As BindingSource
+        Dim t As DataTable = If(estimate, CType(New torriVio.CurrentEstDataSet().Items, DataTable), New torriVio.EstMasterDataSet().DSR)
+        Dim cols = {"ItemNum", "Description", "IsRateItem", "ItemTyp", "SubHeadNo", If(estimate, "DeleteItem", "IncludeInEst"), "Quantity"}
+        For Each r In {({"1", "Earth work", False, 1, 1, False, DBNull.Value}), ({"1.1", "Excavation in soil", True, 1, 1, True, 0}),
+                       ({"1.2", "Men's toilet block", True, 2, 1, False, 5}), ({"7.1", "Brick work", True, 3, 7, True, 3}),
+                       ({"15.1", "Cement mortar", True, 4, 15, False, DBNull.Value})}
+            Dim row = t.NewRow()
+            For i = 0 To cols.Length - 1
+                row(cols(i)) = r(i)
+            Next
+            t.Rows.Add(row)
         Next
-        t.Rows.Add("1", "Earth work", False, 1, 1, False, 0)
-        t.Rows.Add("1.1", "Excavation in soil", True, 1, 1, True, 0)
-        t.Rows.Add("1.2", "Men's toilet block", True, 2, 1, False, 5)
-        t.Rows.Add("7.1", "Brick work", True, 3, 7, True, 3)
-        t.Rows.Add("15.1", "Cement mortar", True, 4, 15, False, 0)
         Return New BindingSource With {.DataSource = t}
     End Function
 
@@ -51,10 +55,10 @@ Public Class CustomControlsTests
 
     <Fact>
     Public Sub FilterItemsPanel_FiltersItemsList()
-        Dim bs = NewItems()
+        Dim bs = NewItems(True)
         Using frm As New Form
             Dim p = NewPanel(frm)
-            p.SetInitialFilterOptions(RateItems.RateItems, DSRitem.AllItemTypes, SelectedItem.SelectedItems, NewSubHeads(), bs, False)
+            p.SetInitialFilterOptions(RateItems.RateItems, DSRitem.AllItemTypes, SelectedItem.SelectedItems, NewSubHeads(), bs, "DeleteItem", False, True)
             Assert.Equal("1.1,7.1", Shown(bs))
             p.ComboBoxDSRitem.SelectedIndex = DSRitem.DSRItems
             Assert.Equal("1.1", Shown(bs))

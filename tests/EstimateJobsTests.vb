@@ -113,12 +113,51 @@ Public Class EstimateJobsTests
         oNSItemAnalysis.DoAnalysis()
 
         Assert.Equal({"True", "True", "True", "False"}, Vals(dsCurrEst.Items, "HasAnalysis", "4.1", "4.3", "4.4", "4.5"))
-        Assert.Equal({"4.1", "4.2", "4.2NS", "4.3"}, RowKeys(dsCurrEst.NSitems))
+        Assert.Equal({"4.1", "4.2NS", "4.3"}, RowKeys(dsCurrEst.NSitems))
         Assert.Equal("3", Vals(dsCurrEst.NSitems, "ItemTyp", "4.2NS")(0))
         Assert.Equal("4.2NS", dsEstMaster.DSR_RA.FindByItemID("a2").CompId)
-        Assert.Equal(5, dsCurrEst.NS_RA.Select("SlNum < 10000").Length)
+        Assert.Equal(4, dsCurrEst.NS_RA.Select("SlNum < 10000").Length)
         Assert.Equal({"101", "102"}, RowKeys(dsCurrEst.NS_BM))
         Assert.Equal({"1250", "700", "2100", "10"}, Vals(dsEstMaster.DSR, "Rate", "4.1", "4.2NS", "4.3", "4.4"))
+    End Sub
+
+    <Fact>
+    Public Sub NonScheduleAnalysisLeavesAScheduleSubItemAlone()
+        Dim master As String = Nothing, est As String = Nothing, folder = NewEst(master, est)
+        Insert(master, "DSR", DsrCols & ",WCCPOH", "16.12", "Tile", "sqm", 1, 1.0, 19.25D, True, 16, "16.0012", 1, 4)
+        Insert(master, "DSR", DsrCols & ",WCCPOH", "16.12J", "Tile NS", "sqm", 1, 1.0, 0D, True, 16, "16.0012J", 3, 4)
+        Insert(est, "Items", ItemCols, "1.1", "16.12J", "Tile NS", "sqm", 1, 1.0, 0D, True, 16, 1.0, "16.0012J", 3)
+        Insert(master, "DSR_RA", RaCols, "a1", "16.12", 1, "101", 1.0, 1)
+        Insert(master, "DSR_RA", RaCols, "a2", "16.12J", 1, "16.12", 1.0, 1)
+        Insert(master, "DSR_BM", "CompId,CompDesc,nUnit,UnitDesc,Rate,NSrate", "101", "Tiles", 1, "sqm", 19.25D, 20.5D)
+        OpenEstimate(master, folder, "Est", isNew:=True)
+
+        oEstimate.MarkHasAnalysis()
+        oEstimate.CopyAnalysisFromMasterToEst()
+        oNSItemAnalysis.DoAnalysis()
+
+        Assert.Equal({"16.12J", "16.12NS"}, RowKeys(dsCurrEst.NSitems))
+        Assert.Equal({"19.25", "", "20.5"}, {Vals(dsEstMaster.DSR, "Rate", "16.12")(0), Vals(dsEstMaster.DSR, "Analyse", "16.12")(0), Vals(dsEstMaster.DSR, "Rate", "16.12NS")(0)})
+    End Sub
+
+    <Fact>
+    Public Sub TotalBasicResourcesClearAResourceNoItemUsesAnyMore()
+        Dim master As String = Nothing, est As String = Nothing, folder = NewEst(master, est)
+        Insert(est, "Items", ItemCols, "1.1", "2.1", "Road", "sqm", 1, 1.0, 0D, True, 2, 4.0, "02.0001", 1)
+        Insert(est, "Items", ItemCols, "1.2", "2.2", "Drain", "m", 1, 1.0, 0D, True, 2, 10.0, "02.0002", 1)
+        Insert(est, "DSR_RA", RaCols, "b1", "2.1", 1, "101", 0.5, 1)
+        Insert(est, "DSR_RA", RaCols, "b2", "2.2", 1, "102", 3.0, 1)
+        Insert(est, "BML_BM", "CompId,CompDesc,nUnit,UnitDesc,Rate", "101", "Emulsion", 1, "t", 400D)
+        Insert(est, "BML_BM", "CompId,CompDesc,nUnit,UnitDesc,Rate", "102", "Beldar", 1, "day", 600D)
+        OpenEstimate(master, folder, "Est", isNew:=True)
+
+        oEstimate.CalcBasicMatLab(dsCurrEst.DSR_RA, dsCurrEst.DSR)
+        Assert.Equal({"2", "800"}, {Vals(dsCurrEst.BML_BM, "Quantity", "101")(0), Vals(dsCurrEst.BML_BM, "Amount", "101")(0)})
+        dsCurrEst.Items.FindByItemNum("2.1").Delete()
+        oEstimate.CalcBasicMatLab(dsCurrEst.DSR_RA, dsCurrEst.DSR)
+
+        Assert.Equal({"", ""}, {Vals(dsCurrEst.BML_BM, "Quantity", "101")(0), Vals(dsCurrEst.BML_BM, "Amount", "101")(0)})
+        Assert.Equal({"30", "18000"}, {Vals(dsCurrEst.BML_BM, "Quantity", "102")(0), Vals(dsCurrEst.BML_BM, "Amount", "102")(0)})
     End Sub
 
     <Fact>

@@ -62,6 +62,23 @@ Public Class FilesAndChangesTests
     End Sub
 
     <Fact>
+    Public Sub EstimateInTheProgramFolderHasNoBackUpList()
+        Dim folder As String = Nothing, db = Master(folder)
+        Dim etm = MakeDb(IO.Path.Combine(Application.StartupPath, "NoBackUp.etm"), "Estimate")
+        Try
+            OpenEstimate(db, "", "NoBackUp")
+            Dim list As New BackUpDataSet
+            oEstimateCalc.FillBackUpDataSet(list)
+            list.BackUpList.AddBackUpListRow("b1", "Est1.est", "First", #1/2/2024#)
+            oEstimateCalc.SaveBackUp(list)
+            Assert.Equal("", oEstimateCalc.EFDconnManager.BackUpConnStrProperty)
+            Assert.True(list.HasChanges())
+        Finally
+            IO.File.Delete(etm)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HelperColumnEditsAloneAreNoChanges()
         Dim folder As String = Nothing, db = Master(folder)
         Dim est = EstimateDb(folder, "Est")

@@ -161,6 +161,25 @@ Public Class MasterUpkeepTests
     End Sub
 
     <Fact>
+    Public Sub DeleteMarkingTakesUsersOfAMarkedItemsChildren()
+        Dim folder As String = Nothing, db = Master(folder, 3, 4)
+        AddItems(db, "DSR", "3.1", "3.1.1=r", "3.1.2=r", "4.1=r", "4.2=r")
+        Analysis(db, "x", "4.1", 10, "3.1.2")
+        OpenEstimate(db, folder, "Est")
+        Dsr("3.1").DeleteItem = True
+
+        Using frm As New Form, panel As New FilterItemsPanel
+            frm.Controls.Add(panel)
+            panel.PopulateCombBoxes({RateItems.MainAndRateItems, RateItems.RateItems}, {DSRitem.AllItemTypes}, {SelectedItem.AllItems, SelectedItem.SelectedItems})
+            oMasterDB.MarkOrphDepItemsForDelete(1, "", panel)
+            Assert.Equal({1, 2, 2, 4}, {"3.1", "3.1.1", "3.1.2", "4.1"}.Select(Function(n) CInt(Dsr(n).DeleteLev)))
+            oMasterDB.DeleteMarked(1, "")
+        End Using
+        Assert.Equal("4.2", Nums(dsEstMaster.DSR))
+        Assert.Empty(dsEstMaster.DSR_RA.Select())
+    End Sub
+
+    <Fact>
     Public Sub NewItemNumberFollowsItemSubHeadOrParent()
         Dim folder As String = Nothing, db = Master(folder, 1, 3, 4)
         AddItems(db, "DSR", "1.1=r", "1.2=r", "1.2A=r", "1.23=r", "1.2A.1=r", "1.2.1=r", "1.2.3=r", "3.4=r", "3.4Z=r", "3.12B=r", "3.12B.1=r")

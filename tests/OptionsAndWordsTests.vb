@@ -77,7 +77,7 @@ Public Class OptionsAndWordsTests
         Assert.Equal({"", "One hundred and Five", "One hundred and Nineteen", "Two crores", "One lakh Five thousands"},
                      {0D, 105D, 119D, 20000000D, 105000D}.Select(Function(n) est.ConvertNumberToWords(n)).ToArray())
         ' Rupee and Paisa for one; half paise round to even.
-        Assert.Equal({"Rupees Seven only", "Rupee One  and one Paisa only", "Rupees Zero  and Fifty Paise only", "Rupees Twelve and Thirty Four Paise only"},
-                     {7D, 1.01D, 0.5D, 12.345D}.Select(Function(n) est.GetRateinWords(n)).ToArray())
+        Assert.Equal({"Rupees Seven only", "Rupee One only", "Rupee One and one Paisa only", "Rupees Zero and Seventy Five Paise only", "Rupees Twelve and Thirty Four Paise only"},
+                     {7D, 1D, 1.01D, 0.75D, 12.345D}.Select(Function(n) est.GetRateinWords(n)).ToArray())
     End Sub
 End Class

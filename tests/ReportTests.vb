@@ -107,6 +107,18 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ItemReportsListEveryItemRightAfterAJustification()
+        SetUp()
+        For Each name In {"detest", "juststat", "nitscheduleprt"}
+            Using New Answerer("OK")
+                oJustification.markItemsForAnalysis()
+            End Using
+            Dim lines As String() = Preview(name)
+            Assert.Equal(4, {"In soil", "PCC", "Plaster", "Special grout"}.Count(Function(d) lines.Any(Function(l) l.Contains(" | " & d & " | "))))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DetailedEstimateGroupsItemsBySubHeadWithSubHeadTotalsCiContingenciesSanctionAndStamps()
         SetUp()
         For Each n In {({"detest", "Detailed Estimate"}), ({"briefde", "Brief Detailed Estimate"})}

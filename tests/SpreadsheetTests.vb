@@ -143,6 +143,18 @@ Public Class SpreadsheetTests
     End Sub
 
     <Fact>
+    Public Sub ImportBasicRatesPadsNumericCodesButNotItemNumbers()
+        Dim master As String = Nothing, est As String = Nothing, folder = Setup(master, est)
+        Insert(master, "DSR_BM", "CompId,NSrate,Analyse", "0007", 310D, True)
+        Insert(master, "DSR_BM", "CompId,Analyse", "3.4", True)
+        OpenEstimate(master, folder, "Est")
+        Dim path = Book(IO.Path.Combine(folder, "r.xlsx"), {"N/W"}, {"Code"}, {"3.4", Nothing, Nothing, Nothing, Nothing, 95}, {7, Nothing, Nothing, Nothing, Nothing, 320})
+
+        Assert.Equal({"Import of basic resource rates from excel completed."}, Import(path, Sub() oMasterDB.ImportBasicRatesFromExcel(AnalysisTypeEnum.NSItemAnalysis)))
+        Assert.Equal({"95", "320"}, Vals(dsEstMaster.DSR_BM, "NSrate", "3.4", "0007"))
+    End Sub
+
+    <Fact>
     Public Sub ImportEstSelectsListedItemsAndAddsNewOnes()
         Dim master As String = Nothing, est As String = Nothing, folder = Setup(master, est)
         OpenEstimate(master, folder, "Est")

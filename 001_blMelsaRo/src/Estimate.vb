@@ -950,9 +950,9 @@ Public Class Estimate
         Dim strInWords As String
         Try
             If RupeeRate = 0 Then
-                strInWords = "Rupees Zero "
+                strInWords = "Rupees Zero"
             ElseIf RupeeRate = 1 Then
-                strInWords = "Rupee One "
+                strInWords = "Rupee One"
             Else
                 strInWords = "Rupees " & ConvertNumberToWords(RupeeRate)
             End If
@@ -1117,10 +1117,10 @@ Public Class Estimate
             End If
         Next
 
+        oNSItemAnalysis.CheckAndCopySubAnalysisItems()
         oDSRanalysis.markAllSubItems()
         oDSRanalysis.ListBasicComp()
 
-        oNSItemAnalysis.CheckAndCopySubAnalysisItems()
         oNSItemAnalysis.markAllSubItems()
         oNSItemAnalysis.ListBasicComp()
 
@@ -1361,13 +1361,9 @@ Public Class Estimate
                 End If
             Next
 
-            ' Zero totals are not written, so a BML_BM row keeps its earlier Quantity or
-            ' Amount when nothing uses it or its rate is zero or null.
-            If TotQty <> 0 Then dr.Item("Quantity") = TotQty
-            If Amount <> 0 Then
-                dr.Item("Amount") = Amount
-
-            End If
+            ' A zero total is written as null, so the reports show it blank.
+            dr.Item("Quantity") = If(TotQty = 0, DBNull.Value, CObj(TotQty))
+            dr.Item("Amount") = If(Amount = 0, DBNull.Value, CObj(Amount))
 
         Next
 

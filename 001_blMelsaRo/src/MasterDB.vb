@@ -519,6 +519,7 @@ Public Class MasterDB
                 If dr2("DeleteItem") Is DBNull.Value OrElse dr2("DeleteItem") = False Then
                     dr2("DeleteItem") = True
                     dr2("DeleteLev") = 2
+                    If pDeleteTable = 1 Or pDeleteTable = 2 Then MarkItemsWithSubAnalysisItem(dr2("ItemNum"), ItemsTable, SortFiltersTable, FilterPref)
                 End If
             Next
             If pDeleteTable = 1 Or pDeleteTable = 2 Then
@@ -1052,7 +1053,7 @@ Public Class MasterDB
                     tItemCode = Trim(.Cells(tRow, 0).Value)
                     If tItemCode = "" Then Exit Do
                     ' Matches the 4-character codes in CompId, so "7" on the sheet finds "0007".
-                    If tItemCode.Length < 4 Then tItemCode = tItemCode.PadLeft(4, "0")
+                    If tItemCode.Length < 4 AndAlso tItemCode.IndexOf(".") < 0 Then tItemCode = tItemCode.PadLeft(4, "0")
                     drv = dv1.FindRows(tItemCode)
                     If drv.Length > 0 Then
                         ' A blank F cell is reported and leaves the existing rate. For

@@ -93,6 +93,7 @@ Public Class EstimateFileDataConnManager
             Return BackUpConnStr
         End Get
         Set(ByVal Value As String)
+            If Value = "" Then BackUpConnStr = "" : Exit Property
             BackUpConnStr = "Data Source=" & Value.Replace("\", "/")
             ' Same rule as the catalogue connection: close first, then point
             ' BackUpListTableAdapter at the new object again.

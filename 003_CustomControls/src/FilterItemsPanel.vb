@@ -156,9 +156,9 @@ Public Class FilterItemsPanel
         If CurrSelectedItem = SelectedItem.SelectedItems Then
             sfilter = sfilter & SelectedFieldName & " = true"
         ElseIf CurrSelectedItem = SelectedItem.ZeroQtyItems And ZeroQtySelectedItem = True Then
-            sfilter = sfilter & " IncludeinEst = true and  IsRateItem = true and bQuantity = 0"
+            sfilter = sfilter & " IncludeinEst = true and  IsRateItem = true and IsNull(Quantity, 0) = 0"
         ElseIf CurrSelectedItem = SelectedItem.ZeroQtyItems Then
-            sfilter = sfilter & " IsRateItem = true and bQuantity = 0"
+            sfilter = sfilter & " IsRateItem = true and IsNull(Quantity, 0) = 0"
         End If
 
         If (CurrSubheadNo <> 0) Then

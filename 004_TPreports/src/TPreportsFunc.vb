@@ -24,7 +24,8 @@ Public Module TPreportsFunc
                 CType(dsCurrEst.DSR, DataTable).DefaultView.RowFilter = ""
             Case "detest", "briefde"
                 Dim r As New xrDetEst
-                CType(dsCurrEst.DSR, DataTable).DefaultView.Sort = "SortBy"
+                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
+                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 r.Name = "Detailed Estimate"
                 If pReportName = "briefde" Then
@@ -34,7 +35,8 @@ Public Module TPreportsFunc
                 ShowPreviewDlg(r)
             Case "juststat", "briefjuststat"
                 Dim r As New xrJustStatement
-                CType(dsCurrEst.DSR, DataTable).DefaultView.Sort = "SortBy"
+                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
+                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 r.Name = "Justification Statement"
                 If pReportName = "briefjuststat" Then
@@ -51,7 +53,8 @@ Public Module TPreportsFunc
                     r.Name = "NIT schedule for Percentage Rate Tender"
                     r.IsItemRateTender = False
                 End If
-                CType(dsCurrEst.DSR, DataTable).DefaultView.Sort = "SortBy"
+                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
+                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 ShowPreviewDlg(r)
             Case "abstract"
