@@ -150,14 +150,15 @@ Public Class EstimateJobsTests
         Insert(est, "BML_BM", "CompId,CompDesc,nUnit,UnitDesc,Rate", "101", "Emulsion", 1, "t", 400D)
         Insert(est, "BML_BM", "CompId,CompDesc,nUnit,UnitDesc,Rate", "102", "Beldar", 1, "day", 600D)
         OpenEstimate(master, folder, "Est", isNew:=True)
+        Dim totals = Function(compId As String) {"Quantity", "Amount"}.Select(Function(c) Vals(dsCurrEst.BML_BM, c, compId)(0))
 
         oEstimate.CalcBasicMatLab(dsCurrEst.DSR_RA, dsCurrEst.DSR)
-        Assert.Equal({"2", "800"}, {Vals(dsCurrEst.BML_BM, "Quantity", "101")(0), Vals(dsCurrEst.BML_BM, "Amount", "101")(0)})
+        Assert.Equal({"2", "800"}, totals("101"))
         dsCurrEst.Items.FindByItemNum("2.1").Delete()
         oEstimate.CalcBasicMatLab(dsCurrEst.DSR_RA, dsCurrEst.DSR)
 
-        Assert.Equal({"", ""}, {Vals(dsCurrEst.BML_BM, "Quantity", "101")(0), Vals(dsCurrEst.BML_BM, "Amount", "101")(0)})
-        Assert.Equal({"30", "18000"}, {Vals(dsCurrEst.BML_BM, "Quantity", "102")(0), Vals(dsCurrEst.BML_BM, "Amount", "102")(0)})
+        Assert.Equal({"", ""}, totals("101"))
+        Assert.Equal({"30", "18000"}, totals("102"))
     End Sub
 
     <Fact>
