@@ -181,8 +181,8 @@ Public Class MasterUpkeepTests
 
     <Fact>
     Public Sub NewItemNumberFollowsItemSubHeadOrParent()
-        Dim folder As String = Nothing, db = Master(folder, 1, 3, 4)
-        AddItems(db, "DSR", "1.1=r", "1.2=r", "1.2A=r", "1.23=r", "1.2A.1=r", "1.2.1=r", "1.2.3=r", "3.4=r", "3.4Z=r", "3.12B=r", "3.12B.1=r")
+        Dim folder As String = Nothing, db = Master(folder, 1, 3, 4, 5)
+        AddItems(db, "DSR", "1.1=r", "1.2=r", "1.2A=r", "1.23=r", "1.2A.1=r", "1.2.1=r", "1.2.3=r", "3.4=r", "3.4Z=r", "3.12B=r", "3.12B.1=r", "5=r")
         OpenEstimate(db, folder, "Est")
         Dim opt As New AddItemOptions
         Dim gen = Function(after As String, itemLevel As Boolean, subHead As Integer)
@@ -195,6 +195,8 @@ Public Class MasterUpkeepTests
 
         Assert.Equal("3.13/3/3", gen("AfterLastItem", True, 3))
         Assert.Equal("4.1/4/3", gen("afterlastitem", True, 4))
+        ' A last number with no second part is followed by its first sub-number.
+        Assert.Equal("5.1/5/3", gen("AfterLastItem", True, 5))
         Assert.Equal("1.2B/1/3", gen("1.2", True, 3))
         Assert.Equal("1.2B/1/3", gen("1.2a", True, 3))
         Assert.Equal("1.1J/1/3", gen("1.1", True, 3))

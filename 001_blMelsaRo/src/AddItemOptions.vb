@@ -171,7 +171,7 @@ GetSubHeadNum:
                 Dim lastItemNum As String = CType(foundRows.GetValue(foundRows.Length - 1).Item("ItemNum"), String)
                 Dim lastSubItemNum As String
                 Dim arrItemNum() As String = lastItemNum.Split(".")
-                lastSubItemNum = arrItemNum.GetValue(1)
+                If arrItemNum.Length > 1 Then lastSubItemNum = arrItemNum.GetValue(1) Else lastSubItemNum = ""
                 For r As Integer = lastSubItemNum.Length - 1 To 0 Step -1
                     If IsNumeric(lastSubItemNum.Substring(r, 1)) Then
                         lastNum = lastSubItemNum.Substring(0, r + 1)
