@@ -57,7 +57,6 @@ Public Class ReportTests
             dsCurrEst.DSR_BM.FindByCompId("101").Rate = 420D
             dsCurrEst.DSR_BM.FindByCompId("102").Rate = 650D
             oJustification.DoAnalysis()
-            ' After the justification: EstTotals clears the RowFilter markItemsForAnalysis leaves on Items.DefaultView.
             oEstimate.EstTotals()
             oEstimate.AddTenderForaTenderer("C1")
             For Each tn In {({"1.1.1", 310D}), ({"2.1", 1450D}), ({"2.2", 55D}), ({"2.3NS", 12D})}

@@ -67,6 +67,8 @@ Public Class TenderJustificationTests
 
         oJustification.markItemsForAnalysis()
         oJustification.ListBasicComp()
+        ' The estimate items and the schedule are left unfiltered for the views bound to them.
+        Assert.Equal({4, 5}, {dsCurrEst.Items.DefaultView.Count, dsEstMaster.DSR.DefaultView.Count})
         Assert.Equal({"2.1", "2.1.1", "3.5"}, RowKeys(dsCurrEst.DSR))
         Assert.Equal({"1.1.1", "SubAI"}, Vals(dsCurrEst.DSR, "EstItemNum", "2.1.1", "3.5"))
         Assert.Equal({"101", "102"}, RowKeys(dsCurrEst.DSR_BM))

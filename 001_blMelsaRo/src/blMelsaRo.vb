@@ -221,6 +221,7 @@ Public Class Justification
         ' ToTable gives a detached copy, and AcceptChanges makes its rows Unchanged. ImportRow
         ' keeps that state, and SetAdded only works on an Unchanged row.
         dt = dv.ToTable
+        dv.RowFilter = ""
         dt.AcceptChanges()
 
         For Each drCurrItemSelect In dt.Rows
@@ -283,6 +284,7 @@ Public Class Justification
         dv.RowFilter = "Analyse=true and IsRateItem=false"
         dv.Sort = "SortBy"
         Dim dt1 As DataTable = dv.ToTable()
+        dv.RowFilter = ""
         dt1.AcceptChanges()
 
         For Each drMasters As DataRow In dt1.Rows
