@@ -176,7 +176,12 @@ Public Module TPreportsFunc
         Catch ex As Exception
 
         End Try
-        pxrReport.ShowPreviewDialog()
+        Try
+            pxrReport.ShowPreviewDialog()
+        Finally
+            pxrReport.PrintingSystem.Dispose()
+            pxrReport.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
