@@ -8,8 +8,14 @@ Public Class xrAOR
             Dim currRow As DataRow = CType(CType(Me.GetCurrentRow(), DataRowView).Row, DataRow)
             Dim childRows() As DataRow = currRow.GetChildRows("DSR_ItemFullDesc")
             ' Only the first linked description row is read, and row 1 is always shown. With no
-            ' linked row the index throws, the catch swallows it, and rows 2-5 keep the previous
-            ' item's visibility.
+            ' linked row, rows 2-5 are hidden.
+            If childRows.Length = 0 Then
+                Me.XrTableRow4.Visible = False
+                Me.XrTableRow5.Visible = False
+                Me.XrTableRow6.Visible = False
+                Me.XrTableRow7.Visible = False
+                Return
+            End If
             If childRows(0).Item("ItemNum5") Is System.DBNull.Value Then
                 Me.XrTableRow4.Visible = False
             Else
