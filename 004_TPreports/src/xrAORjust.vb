@@ -7,8 +7,14 @@ Public Class xrAORjust
             dr = CType(GetCurrentRow(), DataRowView).Row
             Dim childRow() As DataRow
             childRow = dr.GetChildRows("DSR_ItemFullDesc")
-            ' childRow(0) throws when the item has no full-description row; the catch then leaves
-            ' row visibility as the previous item set it.
+            ' An item with no full-description row has no sub-item numbers, so all four rows hide.
+            If childRow.Length = 0 Then
+                XrTableRow4.Visible = False
+                XrTableRow5.Visible = False
+                XrTableRow6.Visible = False
+                XrTableRow7.Visible = False
+                Exit Sub
+            End If
             If childRow(0).Item("ItemNum5") Is System.DBNull.Value Then
                 XrTableRow4.Visible = False
             Else
