@@ -517,7 +517,7 @@ Partial Class xrAORjust
         '
         'xrcRate
         '
-        Me.xrcRate.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DSR.DSRDSR_RA.cRate", "{0:#.00}")})
+        Me.xrcRate.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DSR.DSRDSR_RA.cRate", "{0:0.00}")})
         Me.xrcRate.Location = New System.Drawing.Point(492, 0)
         Me.xrcRate.Name = "xrcRate"
         Me.xrcRate.Size = New System.Drawing.Size(75, 20)

@@ -145,7 +145,7 @@ Partial Class xrBasicResRatesJust
         '
         'xrcSchRate
         '
-        Me.xrcSchRate.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DSR_BM.DSRrate", "{0:#.00}")})
+        Me.xrcSchRate.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DSR_BM.DSRrate", "{0:0.00}")})
         Me.xrcSchRate.Location = New System.Drawing.Point(504, 0)
         Me.xrcSchRate.Name = "xrcSchRate"
         Me.xrcSchRate.Size = New System.Drawing.Size(79, 25)

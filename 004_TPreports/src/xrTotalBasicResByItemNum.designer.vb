@@ -355,7 +355,7 @@ Partial Class xrTotalBasicResByItemNum
         '
         'XrTableCell29
         '
-        Me.XrTableCell29.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Items.Rate", "{0:#.00}")})
+        Me.XrTableCell29.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Items.Rate", "{0:0.00}")})
         Me.XrTableCell29.Location = New System.Drawing.Point(507, 0)
         Me.XrTableCell29.Name = "XrTableCell29"
         Me.XrTableCell29.Size = New System.Drawing.Size(76, 25)
