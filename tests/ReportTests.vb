@@ -128,6 +128,10 @@ Public Class ReportTests
                      "8,500 | Total for SubHd - 2 - Concrete:", "EE detest | AE detest | The estimate is technically sanctioned for Rupees Twelve thousands Nine hundred and Seventy Eight only" &
                      " | Total: | 11,500 | Add CI on SchItems 11,000 @ (110 - 100)/100 | 1,100 | Total: | 12,600 | Add contingencies @ 3% on 12,600 | 378 | Total Estimate Cost in Rupees: | 12,978", "Page:")
         Next
+        ' A sub-head missing from SubHeads prints no name, and its total holds only its own items.
+        dsCurrEst.SubHeads.FindBySubHeadNo(2).Delete()
+        HasBlock(Preview("detest"), "3,000 | Total for SubHd - 1 - Earth work:", "2.1 | PCC | 5 | 1400.00 | 7,000", "2.2 | Plaster | 20 | 50.00 | 1,000",
+                 "2.3 | Special grout | 40 | 12.50 | 500", "8,500")
     End Sub
 
     <Fact>

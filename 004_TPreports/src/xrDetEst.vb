@@ -1,25 +1,26 @@
 Public Class xrDetEst
     Dim SubHeadTotal As Decimal
     Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
+        ' Reset here because the group header prints before each SubHeadNo group's rows, and
+        ' the group footer reads the sum after them.
+        SubHeadTotal = 0
         Try
             Dim row As DataRow = CType(Me.GetCurrentRow, DataRowView).Row
             Dim shno As Integer = row.Item("SubHeadNo")
             Dim subheadRow As DataRow = DataSource.SubHeads.FindBySubHeadNo(shno)
             SubHeadHeader.Text = "Sub Head - " & subheadRow.Item("EstSubHeadNo") & ": " & subheadRow.Item("SubHeadName")
-            ' Reset here because the group header prints before each SubHeadNo group's rows, and
-            ' the group footer reads the sum after them.
-            SubHeadTotal = 0
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub GroupFooter1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupFooter1.BeforePrint
         Try
+            xrLblSubHeadTotal.Text = Format(SubHeadTotal, "###,####,###")
             Dim row As DataRow = CType(Me.GetCurrentRow, DataRowView).Row
             Dim subheadRow As DataRow = DataSource.SubHeads.FindBySubHeadNo(row.Item("SubHeadNo"))
             SubHeadFooter.Text = "Total for SubHd - " & subheadRow.Item("EstSubHeadNo") & " - " & subheadRow.Item("SubHeadName") & ":"
-            xrLblSubHeadTotal.Text = Format(SubHeadTotal, "###,####,###")
         Catch ex As Exception
+            SubHeadFooter.Text = String.Empty
         End Try
     End Sub
 
