@@ -42,12 +42,11 @@ Partial Public Class xrJustStatement
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         ' Shows the item line only for rate items.
         Try
-            ' A null IsRateItem makes the cast throw, so the line keeps the previous row's
-            ' visibility.
+            ' A null IsRateItem is treated as not a rate item, so the line is hidden.
             Dim dr As DataRow = CType(GetCurrentRow(), DataRowView).Row
             ' Both branches set Visible because the same line control is reused for every detail
             ' row. Setting only True would leave it on for the rows that follow.
-            If CType(dr("IsRateItem"), Boolean) Then
+            If Not IsDBNull(dr("IsRateItem")) AndAlso CType(dr("IsRateItem"), Boolean) Then
                 XrLineItem.Visible = True
             Else
                 XrLineItem.Visible = False
@@ -62,9 +61,9 @@ Partial Public Class xrJustStatement
         ' if there is no L1 Rebate do not show line or value.
         Try
             Dim thisDS As torriVio.CurrentEstDataSet = CType(DataSource, torriVio.CurrentEstDataSet)
-            ' If EstTotals has no rows, this throws before the stamps print. The Catch then leaves
-            ' both rows visible and the footer has no stamps.
-            If thisDS.EstTotals.Rows(0)("L1Rebate") = 0 Then
+            ' An empty EstTotals or a null rebate is treated as no rebate, so both rows are
+            ' hidden and the stamps still print.
+            If thisDS.EstTotals.Rows.Count = 0 OrElse IsDBNull(thisDS.EstTotals.Rows(0)("L1Rebate")) OrElse thisDS.EstTotals.Rows(0)("L1Rebate") = 0 Then
                 xrTableRowRebate.Visible = False
                 XrTableRowNetAmt.Visible = False
             End If

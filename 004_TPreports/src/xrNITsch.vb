@@ -36,7 +36,7 @@ Public Class xrNITsch
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         Try
             Dim drSchItem As DataRow = CType(Me.GetCurrentRow, DataRowView).Row
-            If drSchItem.Item("IsRateItem") Then
+            If Not IsDBNull(drSchItem.Item("IsRateItem")) AndAlso drSchItem.Item("IsRateItem") Then
                 If IsItemRateTender Then
                     XrTableRowItem2.Visible = True
                 Else
