@@ -10,6 +10,7 @@ Public Class xrDetEst
             Dim subheadRow As DataRow = DataSource.SubHeads.FindBySubHeadNo(shno)
             SubHeadHeader.Text = "Sub Head - " & subheadRow.Item("EstSubHeadNo") & ": " & subheadRow.Item("SubHeadName")
         Catch ex As Exception
+            SubHeadHeader.Text = String.Empty
         End Try
     End Sub
 

@@ -29,13 +29,12 @@ Partial Public Class xrJustStatement
         Try
             Dim drSubHead As DataRow
             Dim theSubHeadNo As Integer = CType(GetCurrentRow(), DataRowView).Row("SubHeadNo")
-            ' If no sub head matches, the exception is swallowed and the label keeps the previous
-            ' group's text.
+            ' If no sub head matches, the label is cleared.
             drSubHead = DirectCast(DataSource.SubHeads.FindBySubHeadNo(theSubHeadNo), DataRow)
             
             SubHeadHeader.Text = "Sub Head - " & drSubHead("EstSubHeadNo") & ": " & drSubHead("SubHeadName")
         Catch ex As Exception
-
+            SubHeadHeader.Text = String.Empty
         End Try
     End Sub
 

@@ -14,7 +14,7 @@ Public Class xrNITsch
     End Sub
 
     ''' <summary>
-    ''' Any failed lookup is swallowed, and the header keeps its last text.
+    ''' Any failed lookup clears the header.
     ''' </summary>
     Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         Try
@@ -23,7 +23,7 @@ Public Class xrNITsch
             Dim drSubHead As DataRow = Me.DataSource.SubHeads.FindBySubHeadNo(iSubHeadNo)
             SubHeadHeader.Text = "Sub Head - " & drSubHead.Item("EstSubHeadNo") & ": " & drSubHead.Item("SubHeadName")
         Catch ex As Exception
-
+            SubHeadHeader.Text = String.Empty
         End Try
 
     End Sub

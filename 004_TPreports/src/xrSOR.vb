@@ -15,7 +15,7 @@ Public Class xrSOR
             dr = CType(Me.DataSource.SubHeads.FindBySubHeadNo(intSubHeadNo), DataRow)
             Me.SubHeadHeader.Text = "Sub Head - " & dr.Item("SubHeadNo") & ": " & dr.Item("SubHeadName")
         Catch ex As Exception
-
+            Me.SubHeadHeader.Text = String.Empty
         End Try
     End Sub
 End Class
