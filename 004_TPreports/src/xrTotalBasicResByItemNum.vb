@@ -10,8 +10,12 @@ Public Class xrTotalBasicResByItemNum
             Dim MainRow As DataRow
             MainRow = CType(Me.GetCurrentRow, DataRowView).Row
             Detailsrows = MainRow.GetChildRows("Items_BasicMatLab")
+            Me.XrTableRow4.Visible = False
+            Me.XrTableRow5.Visible = False
+            Me.XrTableRow6.Visible = False
+            Me.XrTableRow7.Visible = False
             ' With no BasicMatLab child rows, this index throws. The empty Catch swallows it, and
-            ' the rows keep the previous item's visibility.
+            ' the rows stay hidden.
             BasicMatLabRows = Detailsrows(0).GetChildRows("BasicMatLab_ItemFullDesc")
             ' Only the first description row is read. Rows 2–5 show only when their ItemNum is
             ' set, and row 1 always shows.
