@@ -11,8 +11,8 @@ Public Class xrTotalBasicResByRateCode
 
             cRowsDescs = row.GetChildRows("BML_BM_BasicMatLab")
             ' Only the first description row of the first child is read. With no child or
-            ' description rows the indexing throws, the empty Catch swallows it, and rows keep the
-            ' previous item's visibility.
+            ' description rows the indexing throws, and the Catch hides the rows for
+            ' ItemNum2 to ItemNum5.
             Dim cRowsDesrTasks As DataRow() = cRowsDescs(0).GetChildRows("BasicMatLab_ItemFullDesc")
 
             ' The ItemNum1 row always shows; rows for ItemNum2 to ItemNum5 hide when null.
@@ -41,7 +41,10 @@ Public Class xrTotalBasicResByRateCode
             End If
 
         Catch ex As Exception
-
+            XrTableRow4.Visible = False
+            XrTableRow5.Visible = False
+            XrTableRow6.Visible = False
+            XrTableRow7.Visible = False
         End Try
 
     End Sub
