@@ -149,7 +149,7 @@ GetSubHeadNum:
         ' SubHeadNo changes only when the looked-up subhead exists. Otherwise the previous value
         ' stays.
         If oMasterDB.IsSubHeadNoExists(subHead) Then SubHeadNoProperty = subHead
-        ItemTypeProperty = 3
+        ItemTypeProperty = CustomControls.DSRitem.NonScheduleItems
     End Sub
 
     Public Function GetSubHeadName() As String

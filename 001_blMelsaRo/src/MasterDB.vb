@@ -653,7 +653,7 @@ Public Class MasterDB
             If dr.RowState = DataRowState.Deleted Or dr.RowState = DataRowState.Detached Then Continue For
             With dr
                 tItNum = dr("ItemNum")
-                dr("ItemTyp") = 1
+                dr("ItemTyp") = CustomControls.DSRitem.DSRItems
                 If dr("Rate") IsNot DBNull.Value Then
                     If dr("Rate") = 0 Then
                         dr("Rate") = DBNull.Value

@@ -47,7 +47,7 @@ Public Class NSItemAnalysis
                 drNS("UnitDesc") = pdrItem("Unit")
                 drNS("NSRate") = dTotal
                 drNS("Analyse") = True
-                drNS("CompType") = 2
+                drNS("CompType") = CustomControls.CompTypes.SubAI
                 drNS("ItemTyp") = pdrItem("ItemTyp")
                 BMTable.Rows.Add(drNS)
             End If
@@ -107,7 +107,7 @@ Public Class NSItemAnalysis
                     Continue For
                 End If
                 ' Sub items that are already type 3 are used as they stand and are not copied.
-                If drSub("ItemTyp") <> 3 Then   ' 3 - Non schedule item with 0 qty i.e., rate item
+                If drSub("ItemTyp") <> CustomControls.DSRitem.NonScheduleItems Then   ' Non schedule item with 0 qty i.e., rate item
                     strSubItemNum = drSub("ItemNum")
                     strSubSortBy = drSub("SortBy")
                     ' The copy takes the sub item's number plus "NS", so sub item 4.2 becomes
@@ -121,7 +121,7 @@ Public Class NSItemAnalysis
 
                     'Add NS sub item
                     tblNSerted.ImportRow(drSub)
-                    tblNSerted.Rows(tblNSerted.Rows.Count - 1)("ItemTyp") = 3
+                    tblNSerted.Rows(tblNSerted.Rows.Count - 1)("ItemTyp") = CustomControls.DSRitem.NonScheduleItems
                     tblNSerted.Rows(tblNSerted.Rows.Count - 1)("ItemNum") = strSubItemNum & "NS"
                     tblNSerted.Rows(tblNSerted.Rows.Count - 1)("SortBy") = strSubSortBy & "NS"
                     tblNSerted.AcceptChanges()
