@@ -68,7 +68,7 @@ Public Class NSItemAnalysis
     Public Sub CheckAndCopySubAnalysisItems()
         Dim drsNSitem As DataRow()
         ' Item type 3 marks a rate-only non-schedule item.
-        drsNSitem = CType(GlobalValues.dsEstMaster.DSR, DataTable).Select("Analyse=true and IsRateItem = true and ItemTyp=3", _
+        drsNSitem = GlobalValues.dsEstMaster.DSR.Select("Analyse=true and IsRateItem = true and ItemTyp=3", _
                                                                           "SortBy", DataViewRowState.CurrentRows)
         For Each drNS As DataRow In drsNSitem
             CheckAndCopySAforNSitem(drNS)
@@ -84,7 +84,7 @@ Public Class NSItemAnalysis
         Dim tblNSRAerted As New EstMasterDataSet.DSR_RADataTable
         Dim strNSItemNum As String = pdrNS("ItemNum")
         Dim strCompId As String
-        drsRA = CType(GlobalValues.dsEstMaster.DSR_RA, DataTable).Select("ItemNum='" & strNSItemNum & "' and SlNum < 10000", "SlNum", _
+        drsRA = GlobalValues.dsEstMaster.DSR_RA.Select("ItemNum='" & strNSItemNum & "' and SlNum < 10000", "SlNum", _
                                                                       DataViewRowState.CurrentRows)
         For Each drRA In drsRA
             If drRA("CompId") Is DBNull.Value Then
@@ -129,7 +129,7 @@ Public Class NSItemAnalysis
                     ' ImportRow appends, so the last row is the one just imported.
                     drAddedItem = GlobalValues.dsEstMaster.DSR.Rows(GlobalValues.dsEstMaster.DSR.Rows.Count - 1)
                     drAddedItem.SetAdded()
-                    drsAddItems = CType(GlobalValues.dsEstMaster.DSR_RA, DataTable).Select("ItemNum='" & strSubItemNum _
+                    drsAddItems = GlobalValues.dsEstMaster.DSR_RA.Select("ItemNum='" & strSubItemNum _
                                                                             & "' and SlNum < 10000", "SlNum", DataViewRowState.CurrentRows)
                     For Each drAddRA As DataRow In drsAddItems
                         'Add NS sub item RA

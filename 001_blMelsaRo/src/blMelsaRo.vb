@@ -276,9 +276,9 @@ Public Class Justification
         Dim drJustItemRow As DataRow
 
         If fromMaster Then
-            dv = CType(dsEstMaster.DSR, DataTable).DefaultView
+            dv = dsEstMaster.DSR.DefaultView
         Else
-            dv = CType(dsCurrEst.NSitems, DataTable).DefaultView
+            dv = dsCurrEst.NSitems.DefaultView
         End If
         'We don't want items with analysaborated rates, items with fixed rates which are not selected, group titles
         dv.RowFilter = "Analyse=true and IsRateItem=false"
@@ -306,9 +306,9 @@ Public Class Justification
         Dim dt As DataTable
         Dim DV As DataView
         If (fromMaster) Then
-            DV = CType(dsEstMaster.DSR_BM, DataTable).DefaultView
+            DV = dsEstMaster.DSR_BM.DefaultView
         Else
-            DV = CType(dsCurrEst.NS_BM, DataTable).DefaultView
+            DV = dsCurrEst.NS_BM.DefaultView
         End If
         DV.Sort = "cSortBy"
         DV.RowFilter = "Analyse =True"
@@ -433,9 +433,9 @@ Public Class Justification
         Dim dtTemp As DataTable
 
         If fromMaster Then
-            dv = CType(dsEstMaster.DSR_RA, DataTable).DefaultView
+            dv = dsEstMaster.DSR_RA.DefaultView
         Else
-            dv = CType(dsCurrEst.NS_RA, DataTable).DefaultView
+            dv = dsCurrEst.NS_RA.DefaultView
         End If
         'Filter this table on Item Number
         dv.RowFilter = "ItemNum = '" & pItemNum & "'"
@@ -483,10 +483,10 @@ Public Class Justification
             End If
         Next
         'First mark selected items in master table
-        dv = CType(dsCurrEst.Items, DataTable).DefaultView
+        dv = dsCurrEst.Items.DefaultView
         dv.RowFilter = "IsRateItem=true and analyse = true"
 
-        dvMaster = CType(dsEstMaster.DSR, DataTable).DefaultView
+        dvMaster = dsEstMaster.DSR.DefaultView
         dvMaster.Sort = "ItemNum"
         ' The master flags have already been cleared even when this exits early.
         If dv.Count = 0 Then

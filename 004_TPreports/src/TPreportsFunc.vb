@@ -13,19 +13,19 @@ Public Module TPreportsFunc
         Select Case pReportName
             Case "aorjust"
                 Dim rpt As New xrAORjust()
-                CType(dsCurrEst.DSR, DataTable).DefaultView.RowFilter = "IsRateItem=true and Analyse=true"
-                CType(dsCurrEst.DSR, DataTable).DefaultView.Sort = "SortBy"
+                dsCurrEst.DSR.DefaultView.RowFilter = "IsRateItem=true and Analyse=true"
+                dsCurrEst.DSR.DefaultView.Sort = "SortBy"
                 rpt.DataSource = dsCurrEst
                 rpt.Name = "AOR for Justification"
                 ShowPreviewDlg(rpt)
                 ' DefaultView is shared by everything bound to this table, so the filter is
                 ' cleared once the modal preview closes. Otherwise it would carry over to later
                 ' reports. The sort is left in place.
-                CType(dsCurrEst.DSR, DataTable).DefaultView.RowFilter = ""
+                dsCurrEst.DSR.DefaultView.RowFilter = ""
             Case "detest", "briefde"
                 Dim r As New xrDetEst
-                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
-                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
+                dsCurrEst.Items.DefaultView.RowFilter = ""
+                dsCurrEst.Items.DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 r.Name = "Detailed Estimate"
                 If pReportName = "briefde" Then
@@ -35,8 +35,8 @@ Public Module TPreportsFunc
                 ShowPreviewDlg(r)
             Case "juststat", "briefjuststat"
                 Dim r As New xrJustStatement
-                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
-                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
+                dsCurrEst.Items.DefaultView.RowFilter = ""
+                dsCurrEst.Items.DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 r.Name = "Justification Statement"
                 If pReportName = "briefjuststat" Then
@@ -53,20 +53,20 @@ Public Module TPreportsFunc
                     r.Name = "NIT schedule for Percentage Rate Tender"
                     r.IsItemRateTender = False
                 End If
-                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
-                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
+                dsCurrEst.Items.DefaultView.RowFilter = ""
+                dsCurrEst.Items.DefaultView.Sort = "SortBy"
                 r.DataSource = dsCurrEst
                 ShowPreviewDlg(r)
             Case "abstract"
                 Dim r As New xrAbstract()
-                CType(dsCurrEst.SubHeads, DataTable).DefaultView.Sort = "EstSubHeadNo"
+                dsCurrEst.SubHeads.DefaultView.Sort = "EstSubHeadNo"
                 r.DataSource = dsCurrEst
                 r.Name = "Abstract of Cost"
                 ShowPreviewDlg(r)
             Case "basicratesjust", "basicratesblank"
                 Dim rpt As New xrBasicResRatesJust
-                CType(dsCurrEst.DSR_BM, DataTable).DefaultView.RowFilter = "CompType=1 and Analyse=true"
-                CType(dsCurrEst.DSR_BM, DataTable).DefaultView.Sort = "cSortBy"
+                dsCurrEst.DSR_BM.DefaultView.RowFilter = "CompType=1 and Analyse=true"
+                dsCurrEst.DSR_BM.DefaultView.Sort = "cSortBy"
                 rpt.DataSource = dsCurrEst
                 rpt.Name = "List of Basic Resource Rates for Justification"
                 If pReportName = "basicratesblank" Then
@@ -74,77 +74,77 @@ Public Module TPreportsFunc
                     rpt.xrcRate.Visible = False
                 End If
                 ShowPreviewDlg(rpt)
-                CType(dsCurrEst.DSR_BM, DataTable).DefaultView.RowFilter = ""
+                dsCurrEst.DSR_BM.DefaultView.RowFilter = ""
             Case "totalbasicml"
                 Dim rpt As New xrTotalBasicResources
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.RowFilter = "CompType=1"
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.Sort = "cSortBy"
+                dsCurrEst.BML_BM.DefaultView.RowFilter = "CompType=1"
+                dsCurrEst.BML_BM.DefaultView.Sort = "cSortBy"
                 rpt.DataSource = dsCurrEst
                 rpt.Name = "Total Basic Resources"
                 ShowPreviewDlg(rpt)
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.RowFilter = ""
+                dsCurrEst.BML_BM.DefaultView.RowFilter = ""
             Case "basicmlbyitemno"
                 Dim rpt As New xrTotalBasicResByItemNum
-                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = "IsRateItem=true and HasAnalysis=true"
-                CType(dsCurrEst.Items, DataTable).DefaultView.Sort = "SortBy"
+                dsCurrEst.Items.DefaultView.RowFilter = "IsRateItem=true and HasAnalysis=true"
+                dsCurrEst.Items.DefaultView.Sort = "SortBy"
                 rpt.DataSource = dsCurrEst
                 rpt.Name = "Total Basic Resources by Item Number"
                 ShowPreviewDlg(rpt)
-                CType(dsCurrEst.Items, DataTable).DefaultView.RowFilter = ""
+                dsCurrEst.Items.DefaultView.RowFilter = ""
             Case "basicmlbyratecode"
                 Dim rpt As New xrTotalBasicResByRateCode
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.RowFilter = "CompType=1"
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.Sort = "cSortBy"
+                dsCurrEst.BML_BM.DefaultView.RowFilter = "CompType=1"
+                dsCurrEst.BML_BM.DefaultView.Sort = "cSortBy"
                 ' This report reads two tables, so both get filters here and both are cleared
                 ' after the preview.
-                CType(dsCurrEst.DSR, DataTable).DefaultView.RowFilter = "IsRateItem=true and not subanalysisitem"
+                dsCurrEst.DSR.DefaultView.RowFilter = "IsRateItem=true and not subanalysisitem"
                 rpt.DataSource = dsCurrEst
                 rpt.Name = "Total Basic Resources by Resource Code"
                 ShowPreviewDlg(rpt)
-                CType(dsCurrEst.BML_BM, DataTable).DefaultView.RowFilter = ""
-                CType(dsCurrEst.DSR, DataTable).DefaultView.RowFilter = ""
+                dsCurrEst.BML_BM.DefaultView.RowFilter = ""
+                dsCurrEst.DSR.DefaultView.RowFilter = ""
             Case "mbasicresources", "mbasicresourcesfull"
                 Dim rpt As New xrBasicResources
-                CType(dsEstMaster.DSR_BM, DataTable).DefaultView.RowFilter = "CompType=1"
-                CType(dsEstMaster.DSR_BM, DataTable).DefaultView.Sort = "cSortBy"
+                dsEstMaster.DSR_BM.DefaultView.RowFilter = "CompType=1"
+                dsEstMaster.DSR_BM.DefaultView.Sort = "cSortBy"
                 rpt.DataSource = dsEstMaster
                 ' Runs after the CompType filter is set, because it appends to it.
                 ' "mbasicresources" ends up as "CompType=1 and Analyse=true".
                 ' "mbasicresourcesfull" keeps CompType=1 only.
                 If pReportName = "mbasicresources" Then _
-                    CType(dsEstMaster.DSR_BM, DataTable).DefaultView.RowFilter &= " and Analyse=true"
+                    dsEstMaster.DSR_BM.DefaultView.RowFilter &= " and Analyse=true"
                 rpt.Name = "Basic Resources"
                 ShowPreviewDlg(rpt)
-                CType(dsEstMaster.DSR_BM, DataTable).DefaultView.RowFilter = ""
+                dsEstMaster.DSR_BM.DefaultView.RowFilter = ""
             Case "sor", "sorfull", "soranalysetrue"
                 Dim rpt As New xrSOR
-                CType(dsEstMaster.DSR, DataTable).DefaultView.Sort = "SortBy"
+                dsEstMaster.DSR.DefaultView.Sort = "SortBy"
                 rpt.DataSource = dsEstMaster
                 If pReportName = "sor" Then
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = "IncludeInEst=true"
+                    dsEstMaster.DSR.DefaultView.RowFilter = "IncludeInEst=true"
                 ElseIf pReportName = "soranalysetrue" Then
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = "Analyse=true"
+                    dsEstMaster.DSR.DefaultView.RowFilter = "Analyse=true"
                 Else
                     ' "sorfull" clears the filter so every schedule row is listed.
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = ""
+                    dsEstMaster.DSR.DefaultView.RowFilter = ""
                 End If
                 rpt.Name = "Schedule of Rates"
                 ShowPreviewDlg(rpt)
-                CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = ""
+                dsEstMaster.DSR.DefaultView.RowFilter = ""
             Case "aor", "aorfull", "aoranalysetrue"
                 Dim rpt As New xrAOR
-                CType(dsEstMaster.DSR, DataTable).DefaultView.Sort = "sortBy"
+                dsEstMaster.DSR.DefaultView.Sort = "sortBy"
                 rpt.DataSource = dsEstMaster
                 If pReportName = "aor" Then
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = "IsRateItem=true and IncludeInEst=true"
+                    dsEstMaster.DSR.DefaultView.RowFilter = "IsRateItem=true and IncludeInEst=true"
                 ElseIf pReportName = "aoranalysetrue" Then
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = "IsRateItem=true and Analyse=true"
+                    dsEstMaster.DSR.DefaultView.RowFilter = "IsRateItem=true and Analyse=true"
                 Else
-                    CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = "IsRateItem=true"
+                    dsEstMaster.DSR.DefaultView.RowFilter = "IsRateItem=true"
                 End If
                 rpt.Name = "Analysis of Rates"
                 ShowPreviewDlg(rpt)
-                CType(dsEstMaster.DSR, DataTable).DefaultView.RowFilter = ""
+                dsEstMaster.DSR.DefaultView.RowFilter = ""
         End Select
     End Sub
 

@@ -5,7 +5,7 @@ Public Class xrAOR
 
     Private Sub GroupHeader2_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader2.BeforePrint
         Try
-            Dim currRow As DataRow = CType(CType(Me.GetCurrentRow(), DataRowView).Row, DataRow)
+            Dim currRow As DataRow = CType(Me.GetCurrentRow(), DataRowView).Row
             Dim childRows() As DataRow = currRow.GetChildRows("DSR_ItemFullDesc")
             ' Only the first linked description row is read, and row 1 is always shown. With no
             ' linked row, rows 2-5 are hidden.
@@ -50,7 +50,7 @@ Public Class xrAOR
     Private Sub AnalysisDetail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles AnalysisDetail.BeforePrint
         Dim currRow As DataRow
         Try
-            currRow = CType(CType(Me.DetailReport.GetCurrentRow(), DataRowView).Row, DataRow)
+            currRow = CType(Me.DetailReport.GetCurrentRow(), DataRowView).Row
         Catch ex As Exception
             Return
         End Try
