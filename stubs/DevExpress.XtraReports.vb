@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraReports report designer and renderer used by 004_TPreports: a
+' Stand-in for the DevExpress XtraReports report designer and renderer used by TPreports: a
 ' plain stand-in. Reports, bands, tables, labels and bindings are plain properties and collections;
 ' ShowPreviewDialog lays the report out as plain text and shows it in a modal window
 ' (ReportPreviewForm) in place of the print preview:

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports CustomControls
 Imports Xunit
 
-' 003_CustomControls as a form uses it: a FilterItemsPanel over an items list, a PercentageBar drawn to a bitmap.
+' CustomControls as a form uses it: a FilterItemsPanel over an items list, a PercentageBar drawn to a bitmap.
 Public Class CustomControlsTests
 
     ' The items in the master's DSR (selected by IncludeInEst) or, for estimate, the estimate's Items

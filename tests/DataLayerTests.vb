@@ -5,7 +5,7 @@ Imports EM = torriVio.EstMasterDataSetTableAdapters
 Imports EF = torriVio.EstimateFileDataDataSetTableAdapters
 Imports Xunit
 
-' 002_torriVio as blEstimateCalc uses it: a connection manager given a file path (Windows style, as the
+' torriVio as blEstimateCalc uses it: a connection manager given a file path (Windows style, as the
 ' code builds it), SetConnection on each adapter, OpenConnection, Fill, CloseConnection.
 Public Class DataLayerTests
 

@@ -26,7 +26,7 @@ Friend Module EstRows
     End Function
 End Module
 
-' Estimate jobs of 001_blMelsaRo: copying master items, totals, analysis copies and total basic
+' Estimate jobs of blMelsaRo: copying master items, totals, analysis copies and total basic
 ' resources, on db files with rows the tests insert.
 Public Class EstimateJobsTests
     <Fact>

@@ -1,7 +1,7 @@
 Imports blMelsaRo
 Imports torriVio
 
-' Files around an estimate in 001_blMelsaRo: the estimate file catalogue, the backup list, unsaved
+' Files around an estimate in blMelsaRo: the estimate file catalogue, the backup list, unsaved
 ' changes and compaction, on db files with rows the tests insert.
 Public Class FilesAndChangesTests
     Private Shared Function Master(ByRef folder As String) As String

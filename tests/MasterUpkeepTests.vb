@@ -1,7 +1,7 @@
 Imports blMelsaRo
 Imports CustomControls
 
-' Master schedule upkeep of 001_blMelsaRo: renumbering, units, delete marking and new item numbers,
+' Master schedule upkeep of blMelsaRo: renumbering, units, delete marking and new item numbers,
 ' on db files with rows the tests insert.
 Public Class MasterUpkeepTests
     ' Inserts items into a DSR or Items table: "12.3" a main item, "12.3.1=r" a rate item.

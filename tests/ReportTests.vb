@@ -1,7 +1,7 @@
 Imports blMelsaRo
 Imports DevExpress.XtraReports.UI
 
-' Reports of 004_TPreports opened through TPreportsFunc.openXrReport on a master and an estimate
+' Reports of TPreports opened through TPreportsFunc.openXrReport on a master and an estimate
 ' set up and computed through blMelsaRo; each preview is read and closed by the test.
 Public Class ReportTests
     Private Const DsrCols As String = "ItemNum,Description,Unit,UnitMod,nDetCostFor,Rate,IsRateItem,SubHeadNo,Sortby,ItemTyp,WCCPOH,Analyse"

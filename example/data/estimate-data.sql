@@ -1,6 +1,6 @@
 -- Sample estimate for the example: five schedule items under four sub-heads, with quantities and
 -- the master's rates. Load it over the schema:
---   sqlite3 sample/Wall/Wall.est < 002_torriVio/schema/Estimate.sql
+--   sqlite3 sample/Wall/Wall.est < torriVio/schema/Estimate.sql
 --   sqlite3 sample/Wall/Wall.est < example/data/estimate-data.sql
 -- Amounts and totals are as Estimate.EstTotals works them out (the example works them out again).
 

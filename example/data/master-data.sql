@@ -1,5 +1,5 @@
 -- Sample master (schedule of rates with analyses) for the example. Load it over the schema:
---   sqlite3 sample/masterSORAOR.tpm < 002_torriVio/schema/Master.sql
+--   sqlite3 sample/masterSORAOR.tpm < torriVio/schema/Master.sql
 --   sqlite3 sample/masterSORAOR.tpm < example/data/master-data.sql
 -- Rates, analysis lines and totals rows are as DSRanalysis.DoAnalysis works them out from the
 -- basic rates (cost for nDetCostFor units, 1% water charges, 15% CPOH, rate per unit, "Say").
