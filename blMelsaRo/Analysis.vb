@@ -358,7 +358,8 @@ Public Class Analysis
                     drMaster = GlobalValues.dsEstMaster.DSR.FindByItemNum(strCompId)
                     If Not drMaster Is Nothing Then
                         pdrComp("SubAnalysisItem") = drMaster("SubAnalysisItem")
-                        dType = CInt(drMaster("WCCPOH"))
+                        ' A blank WCCPOH means both charges apply, as in the item's own analysis.
+                        dType = If(drMaster("WCCPOH") Is System.DBNull.Value, WCCPOHenum.WCCPOH, CInt(drMaster("WCCPOH")))
                     End If
                     strMark = Convert.ToString(pdrComp("Mark"))
                     ' A sub-item whose WCCPOH is not NOWCCPOH is summed into the A total and
@@ -441,7 +442,7 @@ Public Class Analysis
                     vartotal = 1
                     strSubTemp = Format(vartotal, "#########0.00")
                 End If
-                strFinal = strFinal.Replace(VarList(nvarCount), strSubTemp)
+                strFinal = strFinal.Replace(" " & VarList(nvarCount) & " ", " " & strSubTemp & " ")
             End If
         Next
         If strFinal.Contains("TOTAL") Then

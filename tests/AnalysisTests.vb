@@ -52,6 +52,12 @@ Public Class AnalysisTests
         Line(master, "2.1", 30, "99998", 0, Nothing, "Q * 0.1")
         Item(master, "3.1", "each", 10, 4, True)
         Line(master, "3.1", 10, "102", 2)
+        ' A sub-item with a blank WCCPOH carries both charges; variable T leaves the word TOTAL alone.
+        Item(master, "5.2", "cum", 1, DBNull.Value, False)
+        Line(master, "5.2", 10, "103", 1)
+        Item(master, "3.2", "cum", 1, 4, True)
+        Line(master, "3.2", 10, "5.2", 1, "T")
+        Line(master, "3.2", 20, "99998", 0, Nothing, "TOTAL + T")
 
         Dim messages As List(Of String) = Analyse(master, folder)
         oDSRanalysis.ListBasicComp()
@@ -80,6 +86,8 @@ Public Class AnalysisTests
         Assert.Equal({"TOTAL", "Cost of 10 nos", "Per each", "Say"}, Totals("3.1").Select(Function(r) CStr(r("cDescription"))).ToArray())
         Assert.Equal({1000D, 1000D, 100D, 100D}, Amounts("3.1"))
         Assert.Equal(100D, dsr.FindByItemNum("3.1").Rate)
+        ' 100 + 1% + 15% = 116.15, then 116.15 + (116.15 + 116.15).
+        Assert.Equal({116.15D, 348.45D}, {dsr.FindByItemNum("5.2").Rate, dsr.FindByItemNum("3.2").Rate})
         ' ListBasicComp: only the components in use stay flagged.
         Assert.Equal({True, True, True, True, False}, {"101", "102", "103", "5.1", "104"}.Select(Function(c) dsEstMaster.DSR_BM.FindByCompId(c).Analyse).ToArray())
     End Sub
