@@ -214,7 +214,8 @@ Public Class Estimate
         Dim rowSH As DataRow
         Dim drs As DataRow()
         Dim SubHeadNo As Integer
-        For i = 0 To dsCurrEst.SubHeads.Rows.Count - 1
+        ' Backwards, because deleting a row added since the last save removes it from Rows.
+        For i = dsCurrEst.SubHeads.Rows.Count - 1 To 0 Step -1
             rowSH = dsCurrEst.SubHeads.Rows(i)
             ' Reading a field of a Deleted row throws.
             If rowSH.RowState = DataRowState.Deleted Or rowSH.RowState = DataRowState.Detached Then Continue For
@@ -311,7 +312,7 @@ Public Class Estimate
 
 
     ''' <summary>
-    ''' Null Quantity or Rate count as 0 and a null UnitMod as 1.
+    ''' Null Quantity or Rate count as 0 and a null or zero UnitMod as 1.
     ''' </summary>
     Public Sub TenderTotal(ByVal pContractorID As String)
         Dim Quantity As Double
@@ -347,6 +348,7 @@ Public Class Estimate
             Else
                 UnitMod = 1
             End If
+            If UnitMod = 0 Then UnitMod = 1
 
             Amount = Quantity * Rate / UnitMod
             Amount = System.Math.Round(Amount, 0, MidpointRounding.AwayFromZero)
@@ -464,6 +466,7 @@ Public Class Estimate
                 Catch
                     UnitMod = 1.0
                 End Try
+                If UnitMod = 0 Then UnitMod = 1.0
 
 
                 itemAmt = quantity * Rate / UnitMod
@@ -746,8 +749,9 @@ Public Class Estimate
             If dr.Item("UserJustRate") IsNot System.DBNull.Value Then
                 If dr.Item("UserJustRate") = True Then
                     If Not dr.Item("JustRate") Is System.DBNull.Value Then
+                        ' A UnitMod of 0 counts as 1, as in EstTotals.
                         dr("JustAmt") = Math.Round(dr.Item("Quantity") * dr.Item("JustRate") / _
-                                                   dr.Item("UnitMod"), 0, MidpointRounding.AwayFromZero)
+                                                   If(dr.Item("UnitMod") = 0, 1, dr.Item("UnitMod")), 0, MidpointRounding.AwayFromZero)
                     End If
                 End If
             End If

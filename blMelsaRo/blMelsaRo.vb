@@ -347,8 +347,9 @@ Public Class Justification
         drCurrItem.Item("JustRate") = pdrItem.Item("Rate")
 
         ' Amount is quantity times rate over the unit modifier, rounded to whole units with halves
-        ' away from zero. For example, 3 x 155.5 / 1 = 466.5, which is stored as 467.
-        dItemJustAmt = (drCurrItem.Item("Quantity") * pdrItem.Item("Rate")) / drCurrItem.Item("UnitMod")
+        ' away from zero. For example, 3 x 155.5 / 1 = 466.5, which is stored as 467. A UnitMod of 0
+        ' counts as 1, as in the estimate's amounts.
+        dItemJustAmt = (drCurrItem.Item("Quantity") * pdrItem.Item("Rate")) / If(drCurrItem.Item("UnitMod") = 0, 1, drCurrItem.Item("UnitMod"))
         drCurrItem.Item("JustAmt") = Math.Round(dItemJustAmt, 0, MidpointRounding.AwayFromZero)
     End Sub
 

@@ -58,6 +58,15 @@ Public Class EstimateJobsTests
         Assert.Equal("Earth work", dsCurrEst.SubHeads.FindBySubHeadNo(3).SubHeadName)
         Assert.Equal({"True", "True", ""}, Vals(dsEstMaster.DSR, "InEstimate", "3.2", "3.2.1", "3.2.2"))
         Assert.Equal({"False", "False"}, Vals(dsEstMaster.DSR, "IncludeInEst", "3.2.1", "5.4"))
+
+        ' Sub-heads added since the last save that hold no items are dropped on renumbering.
+        For Each sh In {8S, 9S}
+            Dim r = dsCurrEst.SubHeads.NewSubHeadsRow
+            r.SubHeadNo = sh
+            dsCurrEst.SubHeads.AddSubHeadsRow(r)
+        Next
+        oEstimate.RenumberItems()
+        Assert.Equal({"3", "5"}, RowKeys(dsCurrEst.SubHeads))
     End Sub
 
     <Fact>
@@ -73,6 +82,8 @@ Public Class EstimateJobsTests
         Insert(est, "Items", ItemCols & ",Analyse", "2.1", "2.1", "PCC", "cum", 1, 1.0, 50D, True, 2, 100.0, "02.0001", 2, True)
         Insert(est, "EstData", "ID,CI,Contingencies", "d", 112.0, 3.0)
         OpenEstimate(master, folder, "Est", isNew:=True)
+        ' A UnitMod of 0 counts as 1.
+        dsCurrEst.Items.FindByItemNum("1.2").UnitMod = 0
 
         oEstimate.EstTotals()
         oEstimate.CalPercetageofEC()

@@ -64,6 +64,9 @@ Public Class TenderJustificationTests
             Insert(est, "Tenders", "TenderID,ContractorID,ItemNum,SortBy,Rate", "C1" & tn(0), "C1", tn(0), "02.000" & tn(0).ToString().Substring(2), tn(1))
         Next
         OpenEstimate(master, folder, "Est", isNew:=True)
+        ' A UnitMod of 0 counts as 1 for the justified amounts too.
+        dsCurrEst.Items.FindByItemNum("2.1.1").UnitMod = 0
+        dsCurrEst.Items.FindByItemNum("2.2").UnitMod = 0
 
         oJustification.markItemsForAnalysis()
         oJustification.ListBasicComp()
@@ -113,6 +116,8 @@ Public Class TenderJustificationTests
         Dim master As String = Nothing, est As String = Nothing, folder = TwoItemEstimate(master, est)
         Insert(est, "Tenderers", TendererCols, "C1", "M/s", "Alpha", 0.0)
         OpenEstimate(master, folder, "Est", isNew:=True)
+        ' A UnitMod of 0, copied into the tender, counts as 1.
+        dsCurrEst.Items.FindByItemNum("1.1.1").UnitMod = 0
         oEstimate.AddTenderForaTenderer("C1")
         dsCurrEst.Tenders.FindByTenderID("C11.1.1").Rate = 110D
         Using a As New Answerer("OK")
