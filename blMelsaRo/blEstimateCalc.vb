@@ -119,11 +119,11 @@ Public Class blEstimateCalc
             'open connection
             EFDconnManager.BackUpOpenConnection()
 
-            'update database
-            SaveTable(pBackUp.BackUpList, "ID", AddressOf taBackUpList.Update)
-
-            'make sure dataset does not contain changes
-            pBackUp.AcceptChanges()
+            'update database; rows that could not be saved keep their changes
+            If SaveTable(pBackUp.BackUpList, "ID", AddressOf taBackUpList.Update) Then
+                'make sure dataset does not contain changes
+                pBackUp.AcceptChanges()
+            End If
             pBackUp.EnforceConstraints = True
 
             'close connection
@@ -368,10 +368,10 @@ Public Class blEstimateCalc
     Public Delegate Function UpdateMethod(ByVal dRows() As DataRow) As Integer
     ''' <summary>
     ''' Sends one table's pending changes through pUpdateMethod, an adapter Update that takes a row
-    ''' array. Afterwards all changes on the table are accepted, whether or not every batch
-    ''' succeeded.
+    ''' array. Only when every batch succeeded are all changes on the table accepted; True then.
     ''' </summary>
-    Private Sub SaveTable(ByVal dtTable As DataTable, ByVal pKey As String, ByVal pUpdateMethod As UpdateMethod)
+    Private Function SaveTable(ByVal dtTable As DataTable, ByVal pKey As String, ByVal pUpdateMethod As UpdateMethod) As Boolean
+        Dim blnSaved As Boolean = True
 
         Dim allChanges() As DataRow = dtTable.Select("", "", DataViewRowState.ModifiedCurrent)
 
@@ -384,8 +384,8 @@ Public Class blEstimateCalc
         Next
 
         ' Deletes go first, then inserts, then updates. Each batch has its own Try, so a failure
-        ' in one still lets the later batches run. A failed batch only shows a message and is not
-        ' rethrown.
+        ' in one still lets the later batches run. A failed batch shows a message and is not
+        ' rethrown; its rows keep their changes.
         Try
 
             allChanges = dtTable.Select("", "", DataViewRowState.Deleted)
@@ -397,6 +397,7 @@ Public Class blEstimateCalc
             End If
 
         Catch deleteException As Exception
+            blnSaved = False
 
             MessageBox.Show("Could not delete rows in table " & dtTable.TableName)
 
@@ -413,6 +414,7 @@ Public Class blEstimateCalc
             End If
 
         Catch addException As Exception
+            blnSaved = False
 
             MessageBox.Show("Could not add  in table " & dtTable.TableName)
 
@@ -429,16 +431,17 @@ Public Class blEstimateCalc
             End If
 
         Catch modifyException As Exception
+            blnSaved = False
 
             MessageBox.Show("Could not modify  in table " & dtTable.TableName)
 
         End Try
 
         ' keep table as if it were unchanged
-        dtTable.AcceptChanges()
+        If blnSaved Then dtTable.AcceptChanges()
+        Return blnSaved
 
-
-    End Sub
+    End Function
 
     '=====================================================
     ' check if estimate master database has been changed
@@ -718,14 +721,16 @@ Public Class blEstimateCalc
 
             ' CompactDatabase writes a new file at destFile and fails if that file already exists,
             ' so callers delete the original first. The same password is given for source and
-            ' destination, so the compacted file keeps it. Errors are only shown, not rethrown, so
-            ' the callers' Catch blocks never see a compaction failure.
+            ' destination, so the compacted file keeps it. Errors are shown, not rethrown, so the
+            ' callers' Catch blocks never see a compaction failure; the source is copied back.
             oJRO.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
                 srcFile & ";Jet OLEDB:Database Password=" & pPassword & ";", _
                 "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
                 destFile & ";Jet OLEDB:Database Password=" & pPassword & ";")
 
         Catch ex As Exception
+            ' The callers have deleted the original, so it is put back from the source copy.
+            System.IO.File.Copy(srcFile, destFile, True)
             MessageBox.Show("Could not compact the accessdatabase")
         End Try
 

@@ -59,6 +59,15 @@ Public Class FilesAndChangesTests
         oEstimateCalc.FillBackUpDataSet(saved)
         Assert.Equal("b1:Before tenders b3:Third", String.Join(" ", saved.BackUpList.Select("", "ID").Select(Function(r) r("ID") & ":" & r("Description"))))
         Assert.Equal(#2/1/2024#, saved.BackUpList.FindByID("b3")._Date)
+
+        ' A row the file already holds cannot be added; its change is kept, not accepted.
+        Insert(backup, "BackUpList", "ID,FileName,Description,Date", "b9", "Est9.est", "Other", #3/1/2024#)
+        list.BackUpList.AddBackUpListRow("b9", "Est9.est", "Ninth", #3/1/2024#)
+        Using a As New Answerer
+            oEstimateCalc.SaveBackUp(list)
+            Assert.Equal({"Could not add  in table BackUpList"}, a.Messages)
+        End Using
+        Assert.Equal(DataRowState.Added, list.BackUpList.FindByID("b9").RowState)
     End Sub
 
     <Fact>
@@ -143,6 +152,14 @@ Public Class FilesAndChangesTests
                               "Could not compact current estimate database " & folder & "\Est\Est.est"}, a.Messages)
             End Using
             Assert.True(IO.File.Exists(db))
+
+            ' A failed compaction puts the estimate file back as it was.
+            IO.File.WriteAllText(EstimateDb(folder, "Est"), "not a database")
+            Using a As New Answerer
+                oEstimateCalc.CompactCurrEst()
+                Assert.Equal({"Could not compact the accessdatabase"}, a.Messages)
+            End Using
+            Assert.Equal("not a database", IO.File.ReadAllText(EstimateDb(folder, "Est")))
         Finally
             IO.File.Delete(installed)
             IO.File.Delete(copy)
