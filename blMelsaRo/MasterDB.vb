@@ -1177,9 +1177,8 @@ Public Class MasterDB
 
                 DoFormat(lSht, 3, drT.Length, False)
 
-                ' Chr(70 + n*2) is the last tenderer's amount column: with 2 tenderers, Chr(74) =
-                ' "J". Single-letter names go only up to Chr(90) = "Z", which is 10 tenderers.
-                lTendererLast = Chr(70 + drT.Length * 2)
+                ' Column 6 + n*2 is the last tenderer's amount column: with 2 tenderers, 10 = "J".
+                lTendererLast = ColumnLetters(6 + drT.Length * 2)
                 lHeadingRNo = 3
                 tRowStart = 4
                 drItem = pCompStat.Select("ItemTyp < 99", "SortBy", DataViewRowState.CurrentRows)
@@ -1301,7 +1300,7 @@ Public Class MasterDB
             ' After this loop, i = tNumbOfItems + 1. The AutoFit range at the end of the method
             ' relies on that value.
             For i = 1 To tNumbOfItems
-                lSht.Range(Chr(70 + i * 2) & lHeadingRNo & ":" & Chr(70 + i * 2) & tRowStart).Borders(BordersIndex.EdgeRight).Weight = BorderWeight.Hairline
+                lSht.Range(ColumnLetters(6 + i * 2) & lHeadingRNo & ":" & ColumnLetters(6 + i * 2) & tRowStart).Borders(BordersIndex.EdgeRight).Weight = BorderWeight.Hairline
             Next
 
             lSht.Range("A" & tRowStart & ":" & lTendererLast & tRowStart).Borders(BordersIndex.EdgeBottom).Weight = BorderWeight.Hairline
@@ -1377,8 +1376,8 @@ Public Class MasterDB
             End If
 
             ' i is one past the last tenderer here, so the range runs to the column after the last
-            ' amount column. With no tenderers, Chr(72) = "H" covers the G and H number columns.
-            lSht.Range("C" & lHeadingRNo + 1 & ":" & Chr(70 + i * 2) & tRowStart).Columns.AutoFit()
+            ' amount column. With no tenderers, column 8 = "H" covers the G and H number columns.
+            lSht.Range("C" & lHeadingRNo + 1 & ":" & ColumnLetters(6 + i * 2) & tRowStart).Columns.AutoFit()
             WBDsgner.Show()
         Finally
             wbSet.ReleaseLock()
@@ -1386,10 +1385,18 @@ Public Class MasterDB
     End Sub
 
     ''' <summary>
-    ''' Column letters are computed with Chr. 70 is "F" and 71 is "G", so the heading border runs to
-    ''' G when there is a "Rate in Words" column. Tenderer I's rate column is Chr(69 + I*2) and its
-    ''' amount column Chr(70 + I*2): for I = 1, these are G and H.
+    ''' Column letters are computed with ColumnLetters from 1-based numbers. 6 is "F" and 7 is "G", so
+    ''' the heading border runs to G when there is a "Rate in Words" column. Tenderer I's rate column
+    ''' is 5 + I*2 and its amount column 6 + I*2: for I = 1, these are G and H.
     ''' </summary>
+    ''' <summary>
+    ''' The letters of a 1-based sheet column: 8 is "H", 27 is "AA".
+    ''' </summary>
+    Private Shared Function ColumnLetters(ByVal nColumn As Integer) As String
+        If nColumn > 26 Then Return ColumnLetters((nColumn - 1) \ 26) & Chr(65 + (nColumn - 1) Mod 26)
+        Return Chr(64 + nColumn)
+    End Function
+
     Public Sub DoFormat(ByVal Sht As IWorksheet, ByVal HeadingRNo As Integer, ByVal nTenderers As Integer, ByVal NIT As Boolean)
 
         Dim tRngText As Integer
@@ -1397,15 +1404,15 @@ Public Class MasterDB
 
 
         If NIT Then
-            tRngText = 71
+            tRngText = 7
         Else
-            tRngText = 70
+            tRngText = 6
         End If
         With Sht
             If nTenderers > 0 Then
                 ' Boxes the two tenderer header rows (sheet rows 2 and 3), which hold the tenderer
                 ' serial and the name.
-                With .Range("G2" & ":" & Chr(70 + nTenderers * 2) & 3)
+                With .Range("G2" & ":" & ColumnLetters(6 + nTenderers * 2) & 3)
                     .Borders(BordersIndex.EdgeLeft).Weight = BorderWeight.Hairline
                     .Borders(BordersIndex.EdgeRight).Weight = BorderWeight.Hairline
                     .Borders(BordersIndex.EdgeTop).Weight = BorderWeight.Hairline
@@ -1414,7 +1421,7 @@ Public Class MasterDB
                     .Borders(BordersIndex.InsideHorizontal).Weight = BorderWeight.Hairline
                 End With
             End If
-            With .Range("A" & (HeadingRNo + 1) & ":" & Chr(tRngText + nTenderers * 2) & HeadingRNo + 1)
+            With .Range("A" & (HeadingRNo + 1) & ":" & ColumnLetters(tRngText + nTenderers * 2) & HeadingRNo + 1)
                 .Borders(BordersIndex.EdgeLeft).Weight = BorderWeight.Hairline
                 .Borders(BordersIndex.EdgeRight).Weight = BorderWeight.Hairline
                 .Borders(BordersIndex.EdgeTop).Weight = BorderWeight.Hairline
@@ -1490,10 +1497,10 @@ Public Class MasterDB
             End If
 
             For I = 1 To nTenderers
-                .Cells.Columns(Chr(69 + I * 2) & ":" & Chr(69 + I * 2)).NumberFormat = "###0.00"
-                .Cells.Columns(Chr(70 + I * 2) & ":" & Chr(70 + I * 2)).NumberFormat = "#,##0"
-                .Cells.Columns(Chr(69 + I * 2) & ":" & Chr(69 + I * 2)).ColumnWidth = 9.0
-                .Cells.Columns(Chr(70 + I * 2) & ":" & Chr(70 + I * 2)).ColumnWidth = 10.57
+                .Cells.Columns(ColumnLetters(5 + I * 2) & ":" & ColumnLetters(5 + I * 2)).NumberFormat = "###0.00"
+                .Cells.Columns(ColumnLetters(6 + I * 2) & ":" & ColumnLetters(6 + I * 2)).NumberFormat = "#,##0"
+                .Cells.Columns(ColumnLetters(5 + I * 2) & ":" & ColumnLetters(5 + I * 2)).ColumnWidth = 9.0
+                .Cells.Columns(ColumnLetters(6 + I * 2) & ":" & ColumnLetters(6 + I * 2)).ColumnWidth = 10.57
             Next
 
             .Cells.Rows("1:" & HeadingRNo).HorizontalAlignment = HAlign.Center
@@ -1518,8 +1525,8 @@ Public Class MasterDB
 
         ' Row 1 holds the name of work. It is merged across the full width and wrapped so a long
         ' name fits.
-        Sht.Range("A1:" & Chr(70 + nTenderers * 2) & "1").Merge()
-        Sht.Range("A1:" & Chr(70 + nTenderers * 2) & "1").Rows.AutoFit()
+        Sht.Range("A1:" & ColumnLetters(6 + nTenderers * 2) & "1").Merge()
+        Sht.Range("A1:" & ColumnLetters(6 + nTenderers * 2) & "1").Rows.AutoFit()
         Sht.Cells.Rows("1:1").WrapText = True
         Sht.Cells.Rows("1:1").HorizontalAlignment = HAlign.Left
 

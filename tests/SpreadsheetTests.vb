@@ -251,5 +251,20 @@ Public Class SpreadsheetTests
                      "1" & vbLf & "1.2|Filling|cum|7|250|1750|240|1680|260|1820|1|1.2/|Total||||1750||1680||1820||/" &
                      "|Percentage on Estimated Cost|||||4% below||4% above|||/|Tender Position|||||1st lowest||2nd lowest|||", Text(s, "A2:L8"))
         Assert.Equal({True, False}, {s.Cell("G8").Style.Font.Bold, s.Cell("I8").Style.Font.Bold})
+
+        ' The eleventh tenderer's columns are AA and AB.
+        For n = 3 To 11
+            Dim t = dsCurrEst.Tenderers.NewTenderersRow
+            t.TendererNum = n : t.ContractorID = "C" & n : t.Title = "M/s" : t.Name = "T" & n
+            dsCurrEst.Tenderers.AddTenderersRow(t)
+            cs.Columns.Add("C" & n & "Rate", GetType(Double))
+            cs.Columns.Add("C" & n & "Amt", GetType(Double))
+        Next
+        cs.Rows(0)("C11Amt") = 1700
+        Using a As New Answerer()
+            oMasterDB.WriteCompStatementToExcel(cs, StatementTypeEnum.ComparativeStatement)
+            Assert.Equal({"Export of comparative statement completed"}, a.Messages)
+        End Using
+        Assert.Equal("11/11|/M/s T11|/Rate|Amount/|1700", Text(SaveWindow(IO.Path.Combine(folder, "cs11.xlsx")), "AA2:AB5"))
     End Sub
 End Class
