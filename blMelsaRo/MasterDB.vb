@@ -1385,11 +1385,6 @@ Public Class MasterDB
     End Sub
 
     ''' <summary>
-    ''' Column letters are computed with ColumnLetters from 1-based numbers. 6 is "F" and 7 is "G", so
-    ''' the heading border runs to G when there is a "Rate in Words" column. Tenderer I's rate column
-    ''' is 5 + I*2 and its amount column 6 + I*2: for I = 1, these are G and H.
-    ''' </summary>
-    ''' <summary>
     ''' The letters of a 1-based sheet column: 8 is "H", 27 is "AA".
     ''' </summary>
     Private Shared Function ColumnLetters(ByVal nColumn As Integer) As String
@@ -1397,6 +1392,11 @@ Public Class MasterDB
         Return Chr(64 + nColumn)
     End Function
 
+    ''' <summary>
+    ''' Column letters are computed with ColumnLetters from 1-based numbers. 6 is "F" and 7 is "G", so
+    ''' the heading border runs to G when there is a "Rate in Words" column. Tenderer I's rate column
+    ''' is 5 + I*2 and its amount column 6 + I*2: for I = 1, these are G and H.
+    ''' </summary>
     Public Sub DoFormat(ByVal Sht As IWorksheet, ByVal HeadingRNo As Integer, ByVal nTenderers As Integer, ByVal NIT As Boolean)
 
         Dim tRngText As Integer
